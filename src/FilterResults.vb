@@ -8,6 +8,7 @@ Imports System.Windows.Forms
 Imports System.Reflection
 Imports System.Resources
 
+<Serializable()> _
 Public Class FilterResults
 
 

@@ -9,6 +9,7 @@ Imports Miscellaneous.Units
 ''' This is the typed dataset that holds every material table. It adds file loading and saving,
 ''' filling in missing values, and display copies scaled to the global units.
 ''' </summary>
+<Serializable()> _
 Public Class MaterialsLibrary
 	Inherits Dataset1
 	'************************************************************************************
@@ -1169,6 +1170,15 @@ Public Class MaterialsLibrary
 		AddHandler EventUnitsChanged, AddressOf EventUnitsChangedHandler
 		' This sets the divider and mask from the current global units so the Unit* properties
 		' work before any units change.
+		EventUnitsChangedHandler(sGlobalUnits, Units.UnitDivider(sGlobalUnits))
+	End Sub
+
+	''' <summary>
+	''' Deserialization, and so Copy, builds the copy through this constructor.
+	''' </summary>
+	Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
+		MyBase.New(info, context)
+		AddHandler EventUnitsChanged, AddressOf EventUnitsChangedHandler
 		EventUnitsChangedHandler(sGlobalUnits, Units.UnitDivider(sGlobalUnits))
 	End Sub
 

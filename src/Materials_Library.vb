@@ -114,14 +114,14 @@ Public Class PMLRCC
         Count = 5
         ' Copper fields come before prepreg fields. RowToString writes them in the same order and
         ' with the same CopperLayers value, so positions and columns line up both ways.
-        PMLCopper.ArrayToRow (Array, Row, Count, QualeRia.CSTCopper.CopperLayers.Inner, Divider)
+        PMLCopper.ArrayToRow (Array, Row, Count, PolarDerivedMaterials.CSTCopper.CopperLayers.Core, Divider)
         PMLDielectricPrepreg.ArrayToRow (Array, Row, Count, Divider)
         PMLMaterial.ExtraMaterialsArrayToRow(Array, Row, Count)
     End Function
     Public Shared Function RowToString(ByVal Row As DataRow, ByVal Delimiter As String) As String
         Dim strBuilder As New Text.StringBuilder
         PMLMaterial.MaterialRowToString (strBuilder,Row,Delimiter)
-        PMLCopper.RowToString (strBuilder,Row,QualeRia.CSTCopper.CopperLayers.Inner,Delimiter)
+        PMLCopper.RowToString (strBuilder,Row,PolarDerivedMaterials.CSTCopper.CopperLayers.Core,Delimiter)
         PMLDielectricPrepreg.RowToString (strBuilder,Row, Delimiter)
         PMLMaterial.ExtraMaterialsRowToString (strBuilder,Row, Delimiter)
         Return strBuilder.ToString
@@ -456,14 +456,14 @@ Public Class PMLFoil
 		Count = 5
 		' Passes the same CopperLayers value as RowToString, so the copper fields map to the same
 		' columns on read and write.
-		PMLCopper.ArrayToRow(Array, Row, Count, QualeRia.CSTCopper.CopperLayers.Inner, Divider)
+		PMLCopper.ArrayToRow(Array, Row, Count, PolarDerivedMaterials.CSTCopper.CopperLayers.Core, Divider)
 		PMLMaterial.ExtraMaterialsArrayToRow(Array, Row, Count)
 	End Function
 
 	Public Shared Function RowToString(ByRef Row As DataRow, ByVal Delimiter As String) As String
 		Dim strBuilder As New Text.StringBuilder
 		PMLMaterial.MaterialRowToString(strBuilder, Row, Delimiter)
-		PMLCopper.RowToString(strBuilder, Row, QualeRia.CSTCopper.CopperLayers.Inner, Delimiter)
+		PMLCopper.RowToString(strBuilder, Row, PolarDerivedMaterials.CSTCopper.CopperLayers.Core, Delimiter)
 		' ExtraMaterialsRowToString skips Tolerance, so it is appended here to sit right before
 		' Cost, where ExtraMaterialsArrayToRow looks for it.
 		strBuilder.Append(Format(Row("Tolerance"), "")) : strBuilder.Append(Delimiter)

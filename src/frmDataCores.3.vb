@@ -31,11 +31,11 @@ Partial Public Class frmDataCores
         Me.editSupplierDescription = New System.Windows.Forms.TextBox
         Me.editDescription = New System.Windows.Forms.TextBox
         Me.editStockNumber = New System.Windows.Forms.TextBox
-        Me.editBaseThickness = New ValvaNor.ctlNumericTextBox
-        Me.editFinishedThickness = New ValvaNor.ctlNumericTextBox
+        Me.editBaseThickness = New PolarFormControl.ctlNumericTextBox
+        Me.editFinishedThickness = New PolarFormControl.ctlNumericTextBox
         Me.editDielectricConstant = New System.Windows.Forms.TextBox
-        Me.editUpperCuThickness = New ValvaNor.ctlNumericTextBox
-        Me.editLowerCuThickness = New ValvaNor.ctlNumericTextBox
+        Me.editUpperCuThickness = New PolarFormControl.ctlNumericTextBox
+        Me.editLowerCuThickness = New PolarFormControl.ctlNumericTextBox
         Me.editResinContent = New System.Windows.Forms.TextBox
         Me.lblTg = New System.Windows.Forms.Label
         Me.lblTd = New System.Windows.Forms.Label

@@ -6,6 +6,7 @@ Imports System.Resources
 
 #End Region
 
+<Serializable()> _
 Partial Public Class frmDataCoverlays
     Inherits System.Windows.Forms.Form
     Implements IMaterials

@@ -16,7 +16,7 @@ Partial Public Class frmDataCoverlays
         ' This runs after InitializeComponent because the two thickness boxes are created there
         ' and are Nothing before it. The units are read once, so both boxes keep the units in
         ' force when the form was built.
-        Dim currentUnits As Miscellaneous.Units.eUnits = ValvaNor.ctlNumericTextBox.GlobalUnits
+        Dim currentUnits As Miscellaneous.Units.eUnits = PolarFormControl.ctlNumericTextBox.GlobalUnits
         ' The divider and the mask come from the same units value, so the scaling and the display
         ' format always agree.
         dblDivider = Miscellaneous.Units.UnitDivider(currentUnits)
@@ -63,8 +63,8 @@ Partial Public Class frmDataCoverlays
     Friend WithEvents editSupplierDescription As System.Windows.Forms.TextBox
     Friend WithEvents editDescription As System.Windows.Forms.TextBox
     Friend WithEvents editStockNumber As System.Windows.Forms.TextBox
-    Friend WithEvents editBaseThickness As ValvaNor.ctlNumericTextBox
-    Friend WithEvents editFinishedThickness As ValvaNor.ctlNumericTextBox
+    Friend WithEvents editBaseThickness As PolarFormControl.ctlNumericTextBox
+    Friend WithEvents editFinishedThickness As PolarFormControl.ctlNumericTextBox
     Friend WithEvents editDielectricConstant As System.Windows.Forms.TextBox
     Friend WithEvents lblType As System.Windows.Forms.Label
     Friend WithEvents editType As System.Windows.Forms.TextBox
@@ -102,7 +102,5 @@ Partial Public Class frmDataCoverlays
     Private blnChangedData As Boolean
     Private tempDataSet As Dataset1
 
-    <System.NonSerialized()> Private Shared myResources As System.Reflection.Assembly
-    <System.NonSerialized()> Private Shared rmMessageText As System.Resources.ResourceManager
 
 End Class

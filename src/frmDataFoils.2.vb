@@ -15,7 +15,7 @@ Partial Public Class frmDataFoils
         Me.editSupplierDescription = New System.Windows.Forms.TextBox
         Me.editDescription = New System.Windows.Forms.TextBox
         Me.editStockNumber = New System.Windows.Forms.TextBox
-        Me.editCuThickness = New ValvaNor.ctlNumericTextBox
+        Me.editCuThickness = New PolarFormControl.ctlNumericTextBox
         Me.lblType = New System.Windows.Forms.Label
         Me.editType = New System.Windows.Forms.TextBox
         Me.btnNavFirst = New System.Windows.Forms.Button

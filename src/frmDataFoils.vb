@@ -1,6 +1,7 @@
 Option Strict On
 Option Explicit On
 
+<Serializable()> _
 Partial Public Class frmDataFoils
     Inherits System.Windows.Forms.Form
     Implements IMaterials

@@ -2,6 +2,7 @@ Imports System.Data.OleDb
 Imports PolarFormControl.Miscellaneous
 Imports JalsaTix.Data
 
+<Serializable()> _
 Partial Public Class frmDataIdents
     Inherits System.Windows.Forms.Form
     Implements JalsaTix.IMaterials

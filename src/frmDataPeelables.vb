@@ -5,6 +5,7 @@ Imports System.ComponentModel
 Imports Miscellaneous
 Imports PolarFormControl
 
+<Serializable()> _
 Partial Public Class frmDataPeelables
     Inherits System.Windows.Forms.Form
     Implements IMaterials

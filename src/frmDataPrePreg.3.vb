@@ -26,8 +26,8 @@ Partial Public Class frmDataPrePreg
         Me.editSupplierDescription = New System.Windows.Forms.TextBox
         Me.editDescription = New System.Windows.Forms.TextBox
         Me.editStockNumber = New System.Windows.Forms.TextBox
-        Me.editBaseThickness = New ValvaNor.ctlNumericTextBox
-        Me.editFinishedThickness = New ValvaNor.ctlNumericTextBox
+        Me.editBaseThickness = New PolarFormControl.ctlNumericTextBox
+        Me.editFinishedThickness = New PolarFormControl.ctlNumericTextBox
         Me.editDielectricConstant = New System.Windows.Forms.TextBox
         Me.editResinContent = New System.Windows.Forms.TextBox
         Me.editTg = New System.Windows.Forms.TextBox

@@ -7,6 +7,7 @@ Imports Miscellaneous.Units
 
 #End Region
 
+<Serializable()> _
 Partial Public Class frmDataPrePreg
     Inherits System.Windows.Forms.Form
     Implements IMaterials

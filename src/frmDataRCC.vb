@@ -6,6 +6,7 @@ Imports JalsaTix.Miscellaneous
 Imports System.Reflection
 Imports System.Resources
 
+<Serializable()> _
 Partial Public Class frmDataRCC
     Inherits System.Windows.Forms.Form
 

@@ -17,7 +17,7 @@ Partial Public Class frmDataSolderMasks
         Me.editSupplierDescription = New System.Windows.Forms.TextBox
         Me.editDescription = New System.Windows.Forms.TextBox
         Me.editStockNumber = New System.Windows.Forms.TextBox
-        Me.editMaskThickness = New ValvaNor.ctlNumericTextBox
+        Me.editMaskThickness = New PolarFormControl.ctlNumericTextBox
         Me.editDielectricConstant = New System.Windows.Forms.TextBox
         Me.editColour = New System.Windows.Forms.TextBox
         Me.lblType = New System.Windows.Forms.Label

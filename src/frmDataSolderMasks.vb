@@ -1,3 +1,4 @@
+<Serializable()> _
 Partial Public Class frmDataSolderMasks
     Inherits System.Windows.Forms.Form
     Implements IMaterials

@@ -40,15 +40,15 @@ Partial Public Class frmImport
       mUnits = Value
       ' A value outside these five cases changes mUnits but leaves the radio buttons as they are.
       Select Case Value
-        Case Units.eUnits.eInches
+        Case Units.eUnits.Inch
           rbInches.Checked = True
-        Case Units.eUnits.eMetres
+        Case Units.eUnits.Metre
           rbMetres.Checked = True
-        Case Units.eUnits.eMicrons
+        Case Units.eUnits.Micron
           rbMicrons.Checked = True
-        Case Units.eUnits.eMillimetres
+        Case Units.eUnits.Millimetre
           rbMillimetres.Checked = True
-        Case Units.eUnits.eMils
+        Case Units.eUnits.Mil
           rbMils.Checked = True
       End Select
     End Set
@@ -94,15 +94,15 @@ Partial Public Class frmImport
   Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
     'Set the base Units
     If rbInches.Checked Then
-      mUnits = Units.eUnits.eInches
+      mUnits = Units.eUnits.Inch
     ElseIf rbMetres.Checked Then
-      mUnits = Units.eUnits.eMetres
+      mUnits = Units.eUnits.Metre
     ElseIf rbMicrons.Checked Then
-      mUnits = Units.eUnits.eMicrons
+      mUnits = Units.eUnits.Micron
     ElseIf rbMillimetres.Checked Then
-      mUnits = Units.eUnits.eMillimetres
+      mUnits = Units.eUnits.Millimetre
     ElseIf rbMils.Checked Then
-      mUnits = Units.eUnits.eMils
+      mUnits = Units.eUnits.Mil
     End If
     ' If no unit button is checked, mUnits keeps the value set through LibraryUnits.
     mdblUnitsDivider = Units.UnitDivider(mUnits)

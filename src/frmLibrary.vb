@@ -232,14 +232,14 @@ Partial Public Class frmLibrary
 
     Private Sub rbmms_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbmms.CheckedChanged
 
-        mUnitsDivider = Miscellaneous.Units.UnitDivider(Miscellaneous.Units.eUnits.mMs)
+        mUnitsDivider = Miscellaneous.Units.UnitDivider(Miscellaneous.Units.eUnits.Millimetre)
         Me.btnApply.Enabled = True
 
     End Sub
 
     Private Sub rbMils_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbMils.CheckedChanged
 
-        mUnitsDivider = Miscellaneous.Units.UnitDivider(Miscellaneous.Units.eUnits.mils)
+        mUnitsDivider = Miscellaneous.Units.UnitDivider(Miscellaneous.Units.eUnits.Mil)
         Me.btnApply.Enabled = True
 
     End Sub
