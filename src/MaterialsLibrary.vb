@@ -438,9 +438,9 @@ Public Class MaterialsLibrary
 			MsgBox(e.Message)
 		End Try
 
-		' The version is stamped only when a File row exists. A library saved without one is
-		' written with no version, so the next LoadLibrary with CheckVersion treats it as an old
-		' file and runs the converter on it.
+		' The version is always stamped, in a File row made here when the library has none, so
+		' the next LoadLibrary with CheckVersion does not treat the saved file as an old one.
+		If File.Rows.Count = 0 Then File.AddFileRow(File.NewFileRow)
 		If File.Rows.Count > 0 Then
 			File.Rows(0).Item("Version") = strVersion
 		End If

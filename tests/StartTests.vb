@@ -14,13 +14,8 @@ Public Class StartTests
                        MaterialsLibrary.GlobalUnits = Miscellaneous.Units.eUnits.Mil
                        Dim objLibrary As New MaterialsLibrary
                        objLibrary.LoadLibrary(strFile, True)
-                       frmMaterialsLibrary.LibraryFileName = strFile
-                       Dim frmMain As New frmMaterialsLibrary
-                       frmMain.Library = objLibrary
-                       frmMain.Show()
-                       Application.DoEvents()
-                       Dim dgFoils As DataGrid = CType(FindControl(frmMain, "tbpFoils").Controls(0), DataGrid)
-                       Dim tblShown As DataTable = CType(dgFoils.DataSource, DataTable)
+                       Dim frmMain As frmMaterialsLibrary = ShowMainWindow(objLibrary, strFile)
+                       Dim tblShown As DataTable = ShownTable(frmMain, "tbpFoils")
                        Assert.Equal(2, tblShown.Rows.Count)
                        Assert.Equal(0.69, CDbl(tblShown.Rows(0)("CuThickness")))
                        Assert.Equal(1.38, CDbl(tblShown.Rows(1)("CuThickness")))

@@ -35,6 +35,32 @@ Public Module TestSupport
             IIf(blnVersion, "<File><Version>3.00</Version></File>", "").ToString & "</Dataset1>")
     End Function
 
+    ''' <summary>
+    ''' The start's last steps: the main window on the library, shown.
+    ''' </summary>
+    Public Function ShowMainWindow(ByVal objLibrary As MaterialsLibrary, Optional ByVal strFileName As String = "") As frmMaterialsLibrary
+        frmMaterialsLibrary.LibraryFileName = strFileName
+        Dim frmMain As New frmMaterialsLibrary
+        frmMain.Library = objLibrary
+        frmMain.Show()
+        Application.DoEvents()
+        Return frmMain
+    End Function
+
+    ''' <summary>
+    ''' Clicks a toolbar button of the main window; 2 is Clear, 3 Load, 4 Save.
+    ''' </summary>
+    Public Sub ClickToolBarButton(ByVal frmMain As Form, ByVal intButton As Integer)
+        Dim tlbLibrary As ToolBar = CType(FindControl(frmMain, "tlbLibrary"), ToolBar)
+        GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
+            .Invoke(tlbLibrary, New Object() {New ToolBarButtonClickEventArgs(tlbLibrary.Buttons(intButton))})
+    End Sub
+
+    Public Function ShownTable(ByVal frmMain As Form, ByVal strTabPage As String) As DataTable
+        Dim dgShown As DataGrid = CType(FindControl(frmMain, strTabPage).Controls(0), DataGrid)
+        Return CType(dgShown.DataSource, DataTable)
+    End Function
+
     Public Function FindControl(ByVal objParent As Control, ByVal strName As String) As Control
         Return objParent.Controls.Find(strName, True)(0)
     End Function
