@@ -114,8 +114,10 @@ Public Class CLibImport
                         Case Constants.Files.Coverlays
                             PMLCoverlay.ArrayToRow(strElements, mvarDataRow, Divider)
                     End Select
-                    ' The row is added only after ArrayToRow returns. Rows from earlier lines stay
-                    ' in the table when a later line fails.
+                    ' The row is added only after ArrayToRow returns, with the next ID, since the
+                    ' ID may not be null. Rows from earlier lines stay in the table when a later
+                    ' line fails.
+                    mvarDataRow("ID") = mvarlibLibrary.Tables(mvarFileType).Rows.Count + 1
                     mvarlibLibrary.Tables(mvarFileType).Rows.Add(mvarDataRow)
 
                 End If

@@ -51,7 +51,7 @@ Public Class LibraryFileTests
                        rowFoil.Description = "Half ounce"
                        rowFoil.CuThickness = 17.5
                        objLibrary.Foils.AddFoilsRow(rowFoil)
-                       Dim strFile As String = WriteFile("")
+                       Dim strFile As String = NewFileName()
                        objLibrary.SaveLibrary(strFile)
 
                        Dim blnConverterShown As Boolean

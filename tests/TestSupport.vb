@@ -21,8 +21,15 @@ Public Module TestSupport
         MaterialsLibrary.GlobalUnits = Miscellaneous.Units.eUnits.Micron
     End Sub
 
+    ''' <summary>
+    ''' A new file name in the temporary folder; the file does not exist yet.
+    ''' </summary>
+    Public Function NewFileName(Optional ByVal strExtension As String = ".mlbx") As String
+        Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & strExtension)
+    End Function
+
     Public Function WriteFile(ByVal strText As String, Optional ByVal strExtension As String = ".mlbx") As String
-        Dim strFile As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & strExtension)
+        Dim strFile As String = NewFileName(strExtension)
         File.WriteAllText(strFile, strText)
         Return strFile
     End Function
@@ -67,13 +74,18 @@ Public Module TestSupport
 
     ''' <summary>
     ''' Runs the test body on its own STA thread, as a program's UI thread, and rethrows what it
-    ''' throws.
+    ''' throws. A message box that the test does not answer itself fails the test.
     ''' </summary>
     Public Sub OnUiThread(ByVal objBody As Action)
         Dim exFailure As Exception = Nothing
+        Dim arlUnexpected As New ArrayList
         Dim thrUi As New Thread(Sub()
                                     Try
-                                        objBody()
+                                        AnswerForms(Function(f) f.GetType.Name = "MessageBoxForm", _
+                                                    Sub(f)
+                                                        arlUnexpected.Add(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f))
+                                                        f.Close()
+                                                    End Sub, objBody, 1000)
                                     Catch ex As Exception
                                         exFailure = ex
                                     End Try
@@ -82,6 +94,7 @@ Public Module TestSupport
         thrUi.Start()
         thrUi.Join()
         If exFailure IsNot Nothing Then Throw New Exception(exFailure.Message, exFailure)
+        If arlUnexpected.Count > 0 Then Throw New Exception("Unexpected message: " & arlUnexpected(0).ToString)
     End Sub
 
     ''' <summary>
@@ -89,13 +102,57 @@ Public Module TestSupport
     ''' from the form's own message loop, as a user would answer it.
     ''' </summary>
     Public Sub AnswerDialogs(Of T As Form)(ByVal objAnswer As Action(Of T), ByVal objAction As Action)
+        AnswerForms(Function(f) TypeOf f Is T, Sub(f) objAnswer(CType(f, T)), objAction)
+    End Sub
+
+    ''' <summary>
+    ''' Answers each file dialog that opens while objAction runs with the next of the file names,
+    ''' typed into its file name box and confirmed.
+    ''' </summary>
+    Public Sub AnswerFileDialogs(ByVal strFiles() As String, ByVal objAction As Action)
+        Dim intNext As Integer = 0
+        AnswerForms(Function(f) f.GetType.Name = "DialogForm", _
+                    Sub(f)
+                        For Each objControl As Control In f.Controls
+                            If TypeOf objControl Is ComboBox AndAlso CType(objControl, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then
+                                objControl.Text = strFiles(intNext)
+                            End If
+                        Next
+                        intNext += 1
+                        For Each objControl As Control In f.Controls
+                            If TypeOf objControl Is Button AndAlso (objControl.Text = "Save" OrElse objControl.Text = "Open") Then
+                                CType(objControl, Button).PerformClick()
+                                Exit For
+                            End If
+                        Next
+                    End Sub, objAction)
+    End Sub
+
+    ''' <summary>
+    ''' Answers each message box that opens while objAction runs by clicking the given button, and
+    ''' returns the messages in the order they were shown.
+    ''' </summary>
+    Public Function AnswerMessageBoxes(ByVal strButton As String, ByVal objAction As Action) As ArrayList
+        Dim arlMessages As New ArrayList
+        AnswerForms(Function(f) f.GetType.Name = "MessageBoxForm", _
+                    Sub(f)
+                        arlMessages.Add(f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f))
+                        For Each objControl As Control In f.Controls
+                            If objControl.Text = strButton Then CType(objControl, Button).PerformClick()
+                        Next
+                    End Sub, objAction)
+        Return arlMessages
+    End Function
+
+    Private Sub AnswerForms(ByVal objIsWanted As Func(Of Form, Boolean), ByVal objAnswer As Action(Of Form), ByVal objAction As Action, _
+                            Optional ByVal intInterval As Integer = 50)
         Dim tmrAnswer As New System.Windows.Forms.Timer
-        tmrAnswer.Interval = 50
+        tmrAnswer.Interval = intInterval
         AddHandler tmrAnswer.Tick, Sub()
                                        For Each frmOpen As Form In Application.OpenForms
-                                           If TypeOf frmOpen Is T AndAlso frmOpen.Visible AndAlso frmOpen.Tag Is Nothing Then
+                                           If objIsWanted(frmOpen) AndAlso frmOpen.Visible AndAlso frmOpen.Tag Is Nothing Then
                                                frmOpen.Tag = "answered"
-                                               objAnswer(CType(frmOpen, T))
+                                               objAnswer(frmOpen)
                                                Exit For
                                            End If
                                        Next

@@ -1,0 +1,141 @@
+Imports Miscellaneous
+
+Public Class ImportExportTests
+
+    Private Const Common As String = "<Supplier>Acme</Supplier><SupplierDescription>Acme stock</SupplierDescription><Description>Row one</Description><StockNumber>S-1</StockNumber><Type>Std</Type><Cost>2.5</Cost><Tolerance>7</Tolerance><LeadTime>3</LeadTime><Note1>n1</Note1><Note2>n2</Note2><Note3>n3</Note3><Note4>n4</Note4><Note5>n5</Note5><Size>A4</Size><ID>1</ID>"
+    Private Const Dielectric As String = "<BaseThickness>101.6</BaseThickness><FinishedThickness>88.9</FinishedThickness><DielectricConstant>4.2</DielectricConstant><ResinContent>55</ResinContent><Tg>170</Tg><Td>340</Td><CAFResistance>2</CAFResistance><ZAxisExpansion>3.1</ZAxisExpansion><ExcessResin>5</ExcessResin>"
+
+    Private Shared Function FullLibrary() As MaterialsLibrary
+        Dim objLibrary As New MaterialsLibrary
+        objLibrary.LoadLibrary(WriteLibrary( _
+            "<Foils>" & Common & "<CuThickness>35.56</CuThickness></Foils>" & _
+            "<RCC>" & Common & "<CuThickness>17.78</CuThickness>" & Dielectric & "</RCC>" & _
+            "<PrePreg>" & Common & Dielectric & "</PrePreg>" & _
+            "<Cores>" & Common & "<UpperCuThickness>35.56</UpperCuThickness><LowerCuThickness>17.78</LowerCuThickness>" & Dielectric & "</Cores>" & _
+            "<SolderMasks>" & Common & "<MaskThickness>20.32</MaskThickness><DielectricConstant>3.5</DielectricConstant><Colour>Green</Colour></SolderMasks>" & _
+            "<Idents>" & Common & "<InkThickness>15.24</InkThickness><Colour>White</Colour></Idents>" & _
+            "<Peelables>" & Common & "<InkThickness>304.8</InkThickness><Colour>Blue</Colour></Peelables>" & _
+            "<Coverlays>" & Common & "<BaseThickness>25.4</BaseThickness><FinishedThickness>50.8</FinishedThickness><DielectricConstant>3.4</DielectricConstant></Coverlays>"), True)
+        Return objLibrary
+    End Function
+
+    Private Shared Function Export(ByVal objLibrary As MaterialsLibrary, ByVal filFile As Constants.Files, ByVal strDelimiter As String) As String
+        Dim strFile As String = NewFileName(".csv")
+        Dim objExport As New LibraryExport(objLibrary, filFile, strDelimiter)
+        AnswerFileDialogs(New String() {strFile}, Sub() Assert.True(objExport.CreateCSVFile("csv files (*.csv)|*.csv")))
+        Return strFile
+    End Function
+
+    Private Shared Function Import(ByVal objLibrary As MaterialsLibrary, ByVal filFile As Constants.Files, ByVal strDelimiter As String, _
+                                   ByVal eUnit As Units.eUnits, ByVal strFile As String) As Boolean
+        Dim objImport As New CLibImport
+        Dim blnResult As Boolean
+        objImport.Library = objLibrary
+        objImport.FileType = filFile
+        objImport.Delimiter = strDelimiter
+        AnswerFileDialogs(New String() {strFile}, Sub() blnResult = objImport.OpenCSVFile_WithDialog(Units.UnitDivider(eUnit)))
+        Return blnResult
+    End Function
+
+    ''' <summary>
+    ''' Each material type exported in mils and imported again from mils gives back its rows;
+    ''' thicknesses come back within the mask's rounding.
+    ''' </summary>
+    <Fact>
+    Public Sub EveryMaterialTypeComesBackFromAnExportInMils()
+        OnUiThread(Sub()
+                       StartProgram()
+                       Dim objLibrary As MaterialsLibrary = FullLibrary()
+                       Dim objImported As New MaterialsLibrary
+                       MaterialsLibrary.GlobalUnits = Units.eUnits.Mil
+                       For filFile As Constants.Files = Constants.Files.Foils To Constants.Files.Coverlays
+                           Dim strFile As String = Export(objLibrary, filFile, ",")
+                           Assert.True(Import(objImported, filFile, ",", Units.eUnits.Mil, strFile))
+                           Dim tblSource As DataTable = objLibrary.Tables(filFile)
+                           Dim tblBack As DataTable = objImported.Tables(filFile)
+                           Assert.Equal(1, tblBack.Rows.Count)
+                           For Each colSource As DataColumn In tblSource.Columns
+                               Select Case colSource.ColumnName
+                                   Case "UseInAutoStack", "Outer", "PlanesBothSides"
+                                   Case Else
+                                       Dim objExpected As Object = tblSource.Rows(0)(colSource)
+                                       Dim objActual As Object = tblBack.Rows(0)(colSource.ColumnName)
+                                       If colSource.DataType Is GetType(Double) Then
+                                           Assert.True(Math.Abs(CDbl(objExpected) - CDbl(objActual)) < 0.13, filFile.ToString & "." & colSource.ColumnName & ": " & objActual.ToString)
+                                       Else
+                                           Assert.Equal(objExpected.ToString, objActual.ToString)
+                                       End If
+                               End Select
+                           Next
+                       Next
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The copper thickness of foils and RCCs reaches the exported text in the chosen units.
+    ''' </summary>
+    <Fact>
+    Public Sub FoilCopperIsWrittenInTheChosenUnits()
+        OnUiThread(Sub()
+                       StartProgram()
+                       MaterialsLibrary.GlobalUnits = Units.eUnits.Millimetre
+                       Dim strLines() As String = File.ReadAllLines(Export(FullLibrary(), Constants.Files.Foils, ";"))
+                       Assert.Equal("*Foil;", strLines(0))
+                       Assert.Equal("Std;Acme;Acme stock;Row one;S-1;0.036;7;2.5;3;n1;n2;n3;n4;n5;A4", strLines(2))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AFileForAnotherMaterialTypeIsRefused()
+        OnUiThread(Sub()
+                       StartProgram()
+                       Dim objLibrary As New MaterialsLibrary
+                       Dim strFile As String = WriteFile("*Cores," & vbCrLf & "Std,Acme,d,d,S,1,1,4,4,4" & vbCrLf, ".csv")
+                       Dim blnResult As Boolean = True
+                       Dim arlMessages As ArrayList = AnswerMessageBoxes("OK", Sub() blnResult = Import(objLibrary, Constants.Files.Foils, ",", Units.eUnits.Mil, strFile))
+                       Assert.False(blnResult)
+                       Assert.Equal(1, arlMessages.Count)
+                       Assert.Contains("FOIL", arlMessages(0).ToString)
+                       Assert.Equal(0, objLibrary.Foils.Count)
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Lines that stop after the thickness fields take the defaults of ExtraMaterialsArrayToRow,
+    ''' and each row gets its ID.
+    ''' </summary>
+    <Fact>
+    Public Sub ShortLinesTakeTheDefaultsOfTheExtraFields()
+        OnUiThread(Sub()
+                       StartProgram()
+                       Dim objLibrary As New MaterialsLibrary
+                       Dim strFile As String = WriteFile("*Ident" & vbTab & vbCrLf & "*Type" & vbTab & "Supplier" & vbCrLf & _
+                           "Std" & vbTab & "Acme" & vbTab & "d" & vbTab & "White ink" & vbTab & "I-1" & vbTab & "0.6" & vbTab & "White" & vbCrLf & _
+                           "Std" & vbTab & "Acme" & vbTab & "d" & vbTab & "Red ink" & vbTab & "I-2" & vbTab & "1" & vbTab & "Red" & vbTab & "x" & vbTab & "4" & vbCrLf, ".txt")
+                       Assert.True(Import(objLibrary, Constants.Files.IdentInks, vbTab, Units.eUnits.Mil, strFile))
+                       Assert.Equal(2, objLibrary.Idents.Count)
+                       Dim rowFirst As Dataset1.IdentsRow = objLibrary.Idents(0)
+                       Assert.Equal(15.24, rowFirst.InkThickness, 6)
+                       Assert.Equal("White", rowFirst.Colour)
+                       Assert.Equal(0.0, rowFirst.Tolerance)
+                       Assert.Equal(0.0, rowFirst.Cost)
+                       Assert.Equal(0.0, rowFirst.LeadTime)
+                       Assert.Equal("", rowFirst.Note5)
+                       Assert.Equal("", rowFirst.Size)
+                       Assert.Equal(0.0, objLibrary.Idents(1).Tolerance)
+                       Assert.Equal(4.0, objLibrary.Idents(1).Cost)
+                       Assert.Equal("2", objLibrary.Idents(1).ID)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ARowHoldingTheDelimiterInATextFieldIsFound()
+        StartProgram()
+        Dim objLibrary As MaterialsLibrary = FullLibrary()
+        Assert.False(PMLMaterial.TestRowForDelimiter(objLibrary.Cores(0), Constants.Files.Cores, ","))
+        objLibrary.Cores(0).Note4 = "a,b"
+        Assert.True(PMLMaterial.TestRowForDelimiter(objLibrary.Cores(0), Constants.Files.Cores, ","))
+        Assert.False(PMLMaterial.TestRowForDelimiter(objLibrary.Cores(0), Constants.Files.Cores, ";"))
+    End Sub
+
+End Class
