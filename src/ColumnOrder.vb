@@ -38,7 +38,7 @@ Public Class ColumnOrder
         If dlgSave.ShowDialog() = DialogResult.OK Then SaveColumnOrder(dlgSave.FileName)
     End Sub
 
-    Public Shared Sub SaveColumnOrder(ByVal strFileName As String)
+    Private Shared Sub SaveColumnOrder(ByVal strFileName As String)
         Dim arlOrders() As ArrayList = ColumnOrderArrays()
         Try
             Using sw As New StreamWriter(strFileName)
@@ -63,7 +63,7 @@ Public Class ColumnOrder
         If dlgOpen.ShowDialog() = DialogResult.OK Then LoadColumnOrder(dlgOpen.FileName, blnSilent)
     End Sub
 
-    Public Shared Sub LoadColumnOrder(ByVal strFileName As String, ByVal blnSilent As Boolean)
+    Private Shared Sub LoadColumnOrder(ByVal strFileName As String, ByVal blnSilent As Boolean)
         Dim arlOrders() As ArrayList = ColumnOrderArrays()
         Try
             For Each strLine As String In File.ReadAllLines(strFileName)

@@ -17,7 +17,6 @@ Namespace PolarDerivedMaterials
             Upper
             Lower
             Core
-            Inner
         End Enum
 
         Public LayerType As CST_ClassConstants.LAYERTYPE = CST_ClassConstants.LAYERTYPE.LT_PLANE

@@ -1,0 +1,156 @@
+Imports PolarDerivedMaterials
+
+Public Class GridViewTests
+
+    Private Const TwoFoils As String = _
+        "<Foils><Supplier>Acme</Supplier><Description>Half</Description><CuThickness>17.5</CuThickness><Tolerance>10</Tolerance><ID>1</ID></Foils>" & _
+        "<Foils><Supplier>Bolt</Supplier><Description>One</Description><CuThickness>35</CuThickness><Tolerance>10</Tolerance><ID>2</ID></Foils>"
+
+    Private Shared Sub AddPair(ByVal objFilter As FilterResults, ByVal strLocalField As String, ByVal strField As String, _
+                               ByVal strOperand As String, ByVal strCriteria As String, ByVal strLogic As String)
+        objFilter.thisDataSet.Tables(Constants.TABLES.Local).Rows.Add(New Object() {strLocalField, strOperand, strCriteria, strLogic})
+        objFilter.thisDataSet.Tables(Constants.TABLES.Internal).Rows.Add(New Object() {strField, strOperand, strCriteria, strLogic})
+    End Sub
+
+    <Fact>
+    Public Sub FilterPairsMakeALocalTextAndAnInternalRowFilter()
+        StartProgram()
+        Dim objLibrary As New MaterialsLibrary
+        objLibrary.LoadLibrary(WriteLibrary(TwoFoils), True)
+        Dim objFilter As New FilterResults
+        AddPair(objFilter, "Cu Thickness", "CuThickness", ">", "20", "OR")
+        AddPair(objFilter, "Supplier", "Supplier", "LIKE", "'A*'", "")
+        objFilter.MakeStrings()
+        Assert.Equal(" Cu Thickness > 20 OR Supplier LIKE 'A*' ", objFilter.strResults(Constants.TABLES.Local))
+        Assert.Equal(" CuThickness > 20 OR Supplier LIKE 'A*' ", objFilter.strResults(Constants.TABLES.Internal))
+        Assert.Equal(objFilter.strResults(1), objFilter.MakeString(Constants.TABLES.Internal))
+        Dim dvFoils As New DataView(objLibrary.Foils, objFilter.strResults(1), "", DataViewRowState.CurrentRows)
+        Assert.Equal(2, dvFoils.Count)
+        objFilter.thisDataSet.Tables(1).Rows(0)("Logic") = "AND"
+        objFilter.MakeStrings()
+        dvFoils.RowFilter = objFilter.strResults(1)
+        Assert.Equal(0, dvFoils.Count)
+        objFilter.Clear()
+        Assert.Equal("", objFilter.strResults(1))
+    End Sub
+
+    <Fact>
+    Public Sub AFilterSavedToAFileLoadsBack()
+        StartProgram()
+        Dim objFilter As New FilterResults
+        AddPair(objFilter, "Cu Thickness", "CuThickness", ">=", "35", "")
+        objFilter.fileNumber = Constants.Files.Foils
+        objFilter.MakeStrings()
+        Dim strFile As String = NewFileName(".Foils.mlf")
+        objFilter.SaveFilter(strFile)
+        Dim objLoaded As New FilterResults
+        objLoaded.LoadFilter(strFile)
+        Assert.Equal(" CuThickness >= 35 ", objLoaded.strResults(1))
+        Assert.Equal(" Cu Thickness >= 35 ", objLoaded.strResults(0))
+        Assert.Equal("Cu Thickness", objLoaded.thisDataSet.Tables(0).Rows(0)("Field"))
+    End Sub
+
+    ''' <summary>
+    ''' The set-filter job from the main window: the filter dialog is answered field by field and
+    ''' the grid shows the matching rows; clearing the filter shows all rows again.
+    ''' </summary>
+    <Fact>
+    Public Sub SettingAFilterShowsOnlyTheMatchingRowsUntilItIsCleared()
+        OnUiThread(Sub()
+                       StartProgram()
+                       Dim objLibrary As New MaterialsLibrary
+                       objLibrary.LoadLibrary(WriteLibrary(TwoFoils), True)
+                       Dim frmMain As frmMaterialsLibrary = ShowMainWindow(objLibrary)
+                       Dim dgFoils As DataGrid = CType(FindControl(frmMain, "tbpFoils").Controls(0), DataGrid)
+                       Dim arlMessages As ArrayList = Nothing
+                       AnswerDialogs(Of frmFilterString)(Sub(f)
+                                                             CType(FindControl(f, "cmbField"), ComboBox).SelectedIndex = 4
+                                                             CType(FindControl(f, "cmbOperand"), ComboBox).SelectedItem = ">"
+                                                             FindControl(f, "cmbCriteria").Text = "20"
+                                                             CType(FindControl(f, "cmbAND"), ComboBox).SelectedIndex = 0
+                                                             arlMessages = AnswerMessageBoxes("No", Sub() CType(FindControl(f, "btnOK"), Button).PerformClick())
+                                                         End Sub, Sub() ClickToolBarButton(frmMain, 13))
+                       Assert.Equal(1, arlMessages.Count)
+                       Dim dvShown As DataView = CType(dgFoils.DataSource, DataView)
+                       Assert.Equal(1, dvShown.Count)
+                       Assert.Equal("One", dvShown(0)("Description"))
+                       ClickToolBarButton(frmMain, 14)
+                       Assert.Equal(2, CType(dgFoils.DataSource, DataTable).Rows.Count)
+                       frmMain.Close()
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The column dialog writes the chosen order into the list it is given on OK, and leaves it
+    ''' alone on Cancel.
+    ''' </summary>
+    <Fact>
+    Public Sub TheColumnDialogChangesTheListOnlyOnOK()
+        OnUiThread(Sub()
+                       StartProgram()
+                       Dim objLibrary As New MaterialsLibrary
+                       For Each strButton As String In New String() {"btnCancel", "btnOK"}
+                           Dim arlOrder As New ArrayList(New String() {"Type", "Supplier", "CuThickness"})
+                           Dim frmColumns As New frmColumnSelection
+                           frmColumns.NewArrayList = arlOrder
+                           frmColumns.OriginalArrayList = objLibrary.MakeColumnInternalNameArray(Constants.Files.Foils)
+                           Dim strPressed As String = strButton
+                           AnswerDialogs(Of frmColumnSelection)(Sub(f)
+                                                                    Dim lstChosen As ListBox = Nothing
+                                                                    For Each objControl As Control In FindControl(f, "osSelection").Controls(0).Controls
+                                                                        If TypeOf objControl Is ListBox Then lstChosen = CType(objControl, ListBox)
+                                                                    Next
+                                                                    lstChosen.SelectedItem = "Supplier"
+                                                                    For Each btnMove As Button In FindControl(f, "osSelection").Controls(0).Controls(1).Controls
+                                                                        If btnMove.Text = "<" Then btnMove.PerformClick()
+                                                                    Next
+                                                                    CType(FindControl(f, strPressed), Button).PerformClick()
+                                                                End Sub, Sub() frmColumns.ShowDialog())
+                           If strButton = "btnOK" Then
+                               Assert.Equal(New String() {"Type", "CuThickness"}, arlOrder.ToArray(GetType(String)))
+                           Else
+                               Assert.Equal(3, arlOrder.Count)
+                           End If
+                       Next
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A column order saved to a file and loaded again replaces the lists in place, and the grid
+    ''' styles follow it.
+    ''' </summary>
+    <Fact>
+    Public Sub AColumnOrderSavedAndLoadedStylesTheGrid()
+        OnUiThread(Sub()
+                       StartProgram()
+                       Dim arlFoils As ArrayList = CSTFoil.sColumnOrderArray
+                       Dim arlDefault As New ArrayList(arlFoils)
+                       Dim strFile As String = NewFileName(".mlc")
+                       Try
+                           arlFoils.Clear()
+                           arlFoils.AddRange(New String() {"CuThickness", "Description", "UseInAutoStack"})
+                           AnswerFileDialogs(New String() {strFile}, Sub() ColumnOrder.SaveColumnOrder())
+                           arlFoils.Clear()
+                           arlFoils.Add("Type")
+                           AnswerFileDialogs(New String() {strFile}, Sub() ColumnOrder.LoadColumnOrder(False))
+                           Assert.Same(arlFoils, CSTFoil.sColumnOrderArray)
+                           Assert.Equal(New String() {"CuThickness", "Description", "UseInAutoStack"}, arlFoils.ToArray(GetType(String)))
+                           Assert.Equal(27, CSTCore.sColumnOrderArray.Count)
+
+                           Dim objLibrary As New MaterialsLibrary
+                           Dim tsFoils As DataGridTableStyle = objLibrary.MakeMaterialColumnStyles("Foils", objLibrary.Foils.Columns, arlFoils, False)
+                           Assert.Equal("Foils", tsFoils.MappingName)
+                           Assert.Equal(3, tsFoils.GridColumnStyles.Count)
+                           Assert.Equal("CuThickness", tsFoils.GridColumnStyles(0).MappingName)
+                           Assert.Equal("Cu Thickness", tsFoils.GridColumnStyles(0).HeaderText)
+                           Assert.Equal(125, tsFoils.GridColumnStyles(0).Width)
+                           Assert.Equal(200, tsFoils.GridColumnStyles(1).Width)
+                           Assert.IsType(Of DataGridBoolColumn)(tsFoils.GridColumnStyles(2))
+                       Finally
+                           arlFoils.Clear()
+                           arlFoils.AddRange(arlDefault)
+                       End Try
+                   End Sub)
+    End Sub
+
+End Class
