@@ -178,8 +178,7 @@ Partial Public Class frmDataCores
                         "editSupplierDescription", _
                         "editStockNumber", _
                         "editDescription", _
-                        "editType", _
-                        "editCost"
+                        "editType"
                             objTextBox.Text = " "
                         Case "editNote1", _
                         "editNote2", _

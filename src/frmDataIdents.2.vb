@@ -187,7 +187,7 @@ Partial Public Class frmDataIdents
         For Each objControl As Control In Me.Controls
             If TypeOf objControl Is TextBox Then
                 txtScan = CType(objControl, TextBox)
-                If txtScan.Text = "" Then
+                If txtScan.Text <> "" AndAlso IsNumeric(txtScan.Text) Then
                     Select Case txtScan.Name
 
                         Case "editInkThickness", "editCost", "editLeadTime"

@@ -89,7 +89,7 @@ Partial Public Class frmDataPeelables
             If TypeOf myControl Is TextBox Then
                 boxEntered = CType(myControl, TextBox)
 
-                If boxEntered.Text = "" Then
+                If boxEntered.Text <> "" AndAlso IsNumeric(boxEntered.Text) Then
                     strName = boxEntered.Name
 
                     Select Case strName

@@ -591,6 +591,9 @@ Public Class frmMaterialsLibrary
                 ' The dataset is taken back from the dialog in case the dialog replaced it rather
                 ' than editing it in place.
                 MaterialsLibrary = CType(myForm.DataSet, MaterialsLibrary)
+                ' Rows deleted in the dialog are removed for good, so the Unit tables below don't
+                ' read them.
+                MaterialsLibrary.AcceptChanges()
                 ' The source is cleared first so that assigning the view again forces the grid to
                 ' rebind and show the edited values. This also replaces any filter view active on
                 ' this grid.
@@ -631,6 +634,7 @@ Public Class frmMaterialsLibrary
                 myForm.ShowDialog()
                 mblnLibraryChanged = mblnLibraryChanged Or myForm.DataBaseChanged
                 MaterialsLibrary = CType(myForm.DataSet, MaterialsLibrary)
+                MaterialsLibrary.AcceptChanges()
                 dgCores.DataSource = Nothing
                 dgCores.DataSource = MaterialsLibrary.UnitCores
             End If
@@ -664,6 +668,7 @@ Public Class frmMaterialsLibrary
                 myForm.ShowDialog()
                 mblnLibraryChanged = mblnLibraryChanged Or myForm.DataBaseChanged
                 MaterialsLibrary = CType(myForm.DataSet, MaterialsLibrary)
+                MaterialsLibrary.AcceptChanges()
                 dgCoverlays.DataSource = Nothing
                 dgCoverlays.DataSource = MaterialsLibrary.UnitCoverlays
             End If
@@ -697,6 +702,7 @@ Public Class frmMaterialsLibrary
                 myForm.ShowDialog()
                 mblnLibraryChanged = mblnLibraryChanged Or myForm.DataBaseChanged
                 MaterialsLibrary = CType(myForm.DataSet, MaterialsLibrary)
+                MaterialsLibrary.AcceptChanges()
                 dgIdents.DataSource = Nothing
                 dgIdents.DataSource = MaterialsLibrary.UnitIdents
             End If
@@ -730,6 +736,7 @@ Public Class frmMaterialsLibrary
                 myForm.ShowDialog()
                 mblnLibraryChanged = mblnLibraryChanged Or myForm.DataBaseChanged
                 MaterialsLibrary = CType(myForm.DataSet, MaterialsLibrary)
+                MaterialsLibrary.AcceptChanges()
                 dgPeelables.DataSource = Nothing
                 dgPeelables.DataSource = MaterialsLibrary.UnitPeelables
             End If
@@ -763,6 +770,7 @@ Public Class frmMaterialsLibrary
                 myForm.ShowDialog()
                 mblnLibraryChanged = mblnLibraryChanged Or myForm.DataBaseChanged
                 MaterialsLibrary = CType(myForm.DataSet, MaterialsLibrary)
+                MaterialsLibrary.AcceptChanges()
                 dgPrePreg.DataSource = Nothing
                 dgPrePreg.DataSource = MaterialsLibrary.UnitPrepregs
             End If
@@ -796,6 +804,7 @@ Public Class frmMaterialsLibrary
                 myForm.ShowDialog()
                 mblnLibraryChanged = mblnLibraryChanged Or myForm.DataBaseChanged
                 MaterialsLibrary = CType(myForm.DataSet, MaterialsLibrary)
+                MaterialsLibrary.AcceptChanges()
                 dgRCC.DataSource = Nothing
                 dgRCC.DataSource = MaterialsLibrary.UnitRCCs
             End If
@@ -829,6 +838,7 @@ Public Class frmMaterialsLibrary
                 myForm.ShowDialog()
                 mblnLibraryChanged = mblnLibraryChanged Or myForm.DataBaseChanged
                 MaterialsLibrary = CType(myForm.DataSet, MaterialsLibrary)
+                MaterialsLibrary.AcceptChanges()
                 dgSolderMasks.DataSource = Nothing
                 dgSolderMasks.DataSource = MaterialsLibrary.UnitSolderMasks
             End If

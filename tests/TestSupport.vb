@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -66,6 +67,49 @@ Public Module TestSupport
     Public Function ShownTable(ByVal frmMain As Form, ByVal strTabPage As String) As DataTable
         Dim dgShown As DataGrid = CType(FindControl(frmMain, strTabPage).Controls(0), DataGrid)
         Return CType(dgShown.DataSource, DataTable)
+    End Function
+
+    ''' <summary>
+    ''' Clicks row intRow of the grid on the tab page, as a user would, and answers the detail
+    ''' dialog that opens with objAnswer.
+    ''' </summary>
+    Public Sub ClickGridRow(ByVal frmMain As Form, ByVal strTabPage As String, ByVal intRow As Integer, ByVal objAnswer As Action(Of Form))
+        CType(FindControl(frmMain, "TabControl1"), TabControl).SelectedTab = CType(FindControl(frmMain, strTabPage), TabPage)
+        Application.DoEvents()
+        Dim dgGrid As DataGrid = CType(FindControl(frmMain, strTabPage).Controls(0), DataGrid)
+        dgGrid.CurrentRowIndex = intRow
+        Dim rctCell As Rectangle = dgGrid.GetCellBounds(intRow, 0)
+        Dim objClick As New MouseEventArgs(MouseButtons.Left, 1, rctCell.X + 2, rctCell.Y + 2, 0)
+        AnswerForms(Function(f) f.GetType.Name.StartsWith("frmData"), objAnswer, _
+                    Sub() GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgGrid, New Object() {objClick}))
+    End Sub
+
+    ''' <summary>
+    ''' Moves the focus to the box and types the text into it, as a user would.
+    ''' </summary>
+    Public Sub TypeInto(ByVal frmForm As Form, ByVal strBox As String, ByVal strText As String)
+        Dim txtBox As Control = FindControl(frmForm, strBox)
+        txtBox.Select()
+        Application.DoEvents()
+        txtBox.Text = strText
+    End Sub
+
+    ''' <summary>
+    ''' Moves the focus to the button, which validates the box that had it, and clicks it.
+    ''' </summary>
+    Public Sub Click(ByVal frmForm As Form, ByVal strButton As String)
+        Dim btnClicked As Button = CType(FindControl(frmForm, strButton), Button)
+        btnClicked.Select()
+        Application.DoEvents()
+        btnClicked.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' The error text a form's ErrorProvider1 shows beside a control.
+    ''' </summary>
+    Public Function ErrorText(ByVal frmForm As Form, ByVal strControl As String) As String
+        Dim objProvider As ErrorProvider = CType(frmForm.GetType.GetProperty("ErrorProvider1", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(frmForm), ErrorProvider)
+        Return objProvider.GetError(FindControl(frmForm, strControl))
     End Function
 
     Public Function FindControl(ByVal objParent As Control, ByVal strName As String) As Control
