@@ -339,6 +339,11 @@ Public Class frmAddSwapBrowseGeneric
          End If
 
          If e.Button Is tlbbtnApply Then
+            ' The flags were set in the units table the grid shows; Apply takes them over into
+            ' the library's rows, found by ID as AddObject finds them.
+            For Each r As DataRow In dvDisplaySelection.Table.Rows
+               _CMaterialsLibrary.Tables(mvarCMaterialsFile).Rows(CInt(r.Item("ID")) - 1).Item("UseInAutoStack") = r.Item("UseInAutoStack")
+            Next
             Me.DialogResult = DialogResult.OK
             Exit Sub
          End If

@@ -58,8 +58,8 @@ Public Module TestSupport
     ''' <summary>
     ''' Clicks a toolbar button of the main window; 2 is Clear, 3 Load, 4 Save.
     ''' </summary>
-    Public Sub ClickToolBarButton(ByVal frmMain As Form, ByVal intButton As Integer)
-        Dim tlbLibrary As ToolBar = CType(FindControl(frmMain, "tlbLibrary"), ToolBar)
+    Public Sub ClickToolBarButton(ByVal frmMain As Form, ByVal intButton As Integer, Optional ByVal strToolBar As String = "tlbLibrary")
+        Dim tlbLibrary As ToolBar = CType(FindControl(frmMain, strToolBar), ToolBar)
         GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
             .Invoke(tlbLibrary, New Object() {New ToolBarButtonClickEventArgs(tlbLibrary.Buttons(intButton))})
     End Sub
