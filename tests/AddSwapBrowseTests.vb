@@ -47,15 +47,20 @@ Public Class AddSwapBrowseTests
         Return strLayers.Trim
     End Function
 
+    Private Shared Function Grid(ByVal frmDialog As Form) As DataGrid
+        For Each objControl As Control In frmDialog.Controls
+            If TypeOf objControl Is DataGrid Then Return CType(objControl, DataGrid)
+        Next
+        Return Nothing
+    End Function
+
     ''' <summary>
     ''' Shows the dialog and answers it: the grid row is chosen, then objAct runs on the dialog.
     ''' </summary>
     Private Shared Function Run(ByVal frmDialog As frmAddSwapBrowseGeneric, ByVal intRow As Integer, ByVal objAct As Action(Of frmAddSwapBrowseGeneric)) As DialogResult
         Dim drResult As DialogResult
         AnswerDialogs(Of frmAddSwapBrowseGeneric)(Sub(f)
-                                                      For Each objControl As Control In f.Controls
-                                                          If TypeOf objControl Is DataGrid Then CType(objControl, DataGrid).CurrentRowIndex = intRow
-                                                      Next
+                                                      Grid(f).CurrentRowIndex = intRow
                                                       objAct(f)
                                                   End Sub, Sub() drResult = frmDialog.ShowDialog())
         Return drResult
@@ -142,9 +147,7 @@ Public Class AddSwapBrowseTests
                        Dim frmDialog As New frmAddSwapBrowseGeneric(objLibrary, Constants.Files.PrePregs, "ASSELECT")
                        Assert.Equal(DialogResult.OK, Run(frmDialog, 0, Sub(f)
                                                                            ClickToolBarButton(f, 9, "tlbAddSwapGeneric")
-                                                                           For Each objControl As Control In f.Controls
-                                                                               If TypeOf objControl Is DataGrid Then CType(objControl, DataGrid).Select(0)
-                                                                           Next
+                                                                           Grid(f).Select(0)
                                                                            ClickToolBarButton(f, 11, "tlbAddSwapGeneric")
                                                                            ClickToolBarButton(f, 13, "tlbAddSwapGeneric")
                                                                        End Sub))
@@ -176,9 +179,7 @@ Public Class AddSwapBrowseTests
                        Dim intShown As Integer
                        Run(New frmAddSwapBrowseGeneric(objStack, objLibrary, Constants.Files.PrePregs, "ADD", False), 0, _
                            Sub(f)
-                               For Each objControl As Control In f.Controls
-                                   If TypeOf objControl Is DataGrid Then intShown = CType(CType(objControl, DataGrid).DataSource, DataView).Count
-                               Next
+                               intShown = CType(Grid(f).DataSource, DataView).Count
                                ClickToolBarButton(f, 0, "tlbAddSwapGeneric")
                            End Sub)
                        Assert.Equal(1, intShown)

@@ -41,10 +41,19 @@ Public Class DetailDialogTests
     End Function
 
     ''' <summary>
-    ''' Types 3 mils into a box of the first record's dialog and presses OK; the library
-    ''' then holds it in microns and the grid shows it in mils.
+    ''' In each dialog, 3 mils typed into a thickness box of the first record and OK leave the
+    ''' library holding it in microns, the grid showing it in mils, and the library changed.
     ''' </summary>
-    Private Shared Sub EditReachesTheLibrary(ByVal strTabPage As String, ByVal strTable As String, ByVal strBox As String, ByVal strColumn As String, ByVal strShown As String)
+    <Theory>
+    <InlineData("tbpCores", "Cores", "editBaseThickness", "BaseThickness", "4.00")>
+    <InlineData("tbpPrepregs", "PrePreg", "editFinishedThickness", "FinishedThickness", "5.00")>
+    <InlineData("tbpRCC", "RCC", "editCuThickness", "CuThickness", "0.70")>
+    <InlineData("tbpFoils", "Foils", "editCuThickness", "CuThickness", "1.40")>
+    <InlineData("tbpSoldermasks", "SolderMasks", "editMaskThickness", "MaskThickness", "1.00")>
+    <InlineData("tbpIdents", "Idents", "editInkThickness", "InkThickness", "1.00")>
+    <InlineData("tbpPeelables", "Peelables", "editInkThickness", "InkThickness", "10.00")>
+    <InlineData("tbpCoverlays", "Coverlays", "editFinishedThickness", "FinishedThickness", "2.00")>
+    Public Sub AThicknessTypedInMilsIsStoredInMicrons(ByVal strTabPage As String, ByVal strTable As String, ByVal strBox As String, ByVal strColumn As String, ByVal strShown As String)
         OnUiThread(Sub()
                        Dim frmMain As frmMaterialsLibrary = OpenLibrary()
                        Try
@@ -60,46 +69,6 @@ Public Class DetailDialogTests
                            CloseLibrary(frmMain)
                        End Try
                    End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub ACoreThicknessTypedInMilsIsStoredInMicrons()
-        EditReachesTheLibrary("tbpCores", "Cores", "editBaseThickness", "BaseThickness", "4.00")
-    End Sub
-
-    <Fact>
-    Public Sub APrepregFinishedThicknessTypedInMilsIsStoredInMicrons()
-        EditReachesTheLibrary("tbpPrepregs", "PrePreg", "editFinishedThickness", "FinishedThickness", "5.00")
-    End Sub
-
-    <Fact>
-    Public Sub AnRCCCopperTypedInMilsIsStoredInMicrons()
-        EditReachesTheLibrary("tbpRCC", "RCC", "editCuThickness", "CuThickness", "0.70")
-    End Sub
-
-    <Fact>
-    Public Sub AFoilCopperTypedInMilsIsStoredInMicrons()
-        EditReachesTheLibrary("tbpFoils", "Foils", "editCuThickness", "CuThickness", "1.40")
-    End Sub
-
-    <Fact>
-    Public Sub ASolderMaskThicknessTypedInMilsIsStoredInMicrons()
-        EditReachesTheLibrary("tbpSoldermasks", "SolderMasks", "editMaskThickness", "MaskThickness", "1.00")
-    End Sub
-
-    <Fact>
-    Public Sub AnIdentInkThicknessTypedInMilsIsStoredInMicrons()
-        EditReachesTheLibrary("tbpIdents", "Idents", "editInkThickness", "InkThickness", "1.00")
-    End Sub
-
-    <Fact>
-    Public Sub APeelableInkThicknessTypedInMilsIsStoredInMicrons()
-        EditReachesTheLibrary("tbpPeelables", "Peelables", "editInkThickness", "InkThickness", "10.00")
-    End Sub
-
-    <Fact>
-    Public Sub ACoverlayFinishedThicknessTypedInMilsIsStoredInMicrons()
-        EditReachesTheLibrary("tbpCoverlays", "Coverlays", "editFinishedThickness", "FinishedThickness", "2.00")
     End Sub
 
     ''' <summary>
