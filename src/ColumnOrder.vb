@@ -53,8 +53,9 @@ Public Class ColumnOrder
     End Sub
 
     ''' <summary>
-    ''' Asks for a column order file and reads it into the lists in place. With blnSilent a file
-    ''' that can't be read is not reported.
+    ''' Asks for a column order file and reads it into the lists in place. A file that can't be
+    ''' read, names an unknown table or column, or holds no order line leaves the lists as they
+    ''' were; with blnSilent it is not reported.
     ''' </summary>
     Public Shared Sub LoadColumnOrder(ByVal blnSilent As Boolean)
         Dim dlgOpen As New OpenFileDialog
@@ -65,13 +66,27 @@ Public Class ColumnOrder
 
     Private Shared Sub LoadColumnOrder(ByVal strFileName As String, ByVal blnSilent As Boolean)
         Dim arlOrders() As ArrayList = ColumnOrderArrays()
+        Dim arlRead(arlOrders.Length - 1) As ArrayList
+        Dim dsTables As New Dataset1
+        Dim blnFound As Boolean
         Try
             For Each strLine As String In File.ReadAllLines(strFileName)
                 Dim intEquals As Integer = strLine.IndexOf("=")
                 If intEquals > 0 Then
                     Dim intFile As Integer = CInt([Enum].Parse(GetType(Constants.Files), strLine.Substring(0, intEquals)))
+                    arlRead(intFile) = New ArrayList
+                    If intEquals < strLine.Length - 1 Then arlRead(intFile).AddRange(strLine.Substring(intEquals + 1).Split(","c))
+                    For Each strColumn As String In arlRead(intFile)
+                        If Not dsTables.Tables(intFile).Columns.Contains(strColumn) Then Throw New ArgumentException(strColumn)
+                    Next
+                    blnFound = True
+                End If
+            Next
+            If Not blnFound Then Throw New FormatException(strFileName)
+            For intFile As Integer = 0 To arlOrders.Length - 1
+                If arlRead(intFile) IsNot Nothing Then
                     arlOrders(intFile).Clear()
-                    arlOrders(intFile).AddRange(strLine.Substring(intEquals + 1).Split(","c))
+                    arlOrders(intFile).AddRange(arlRead(intFile))
                 End If
             Next
         Catch ex As Exception

@@ -194,12 +194,12 @@ Partial Public Class frmDataPrePreg
         Next
 
         ' The dielectric constant must be greater than zero. Thickness, cost, lead time, resin
-        ' content and tolerance may be zero but not negative. Any box still blank here is a
-        ' required field the first pass already flagged.
+        ' content and tolerance may be zero but not negative. Only numeric text is checked; any
+        ' box still blank here is a required field the first pass already flagged.
         For Each ctlControl In Me.Controls
             If TypeOf (ctlControl) Is TextBox Then
                 tbTextBox = CType(ctlControl, TextBox)
-                If tbTextBox.Text <> "" Then
+                If IsNumeric(tbTextBox.Text) Then
                     strTemp = tbTextBox.Name
                     Select Case strTemp
                         Case "editDielectricConstant"

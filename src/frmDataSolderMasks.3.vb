@@ -209,7 +209,7 @@ Partial Public Class frmDataSolderMasks
 
             objDataset1.Merge(tempDataSet)
             ' CurrentRecord must be set before DataSet, because the position is applied here.
-            Me.BindingContext(objDataset1, "Soldermasks").Position = CInt(mintCurrentRecord)
+            Me.BindingContext(objDataset1, "SolderMasks").Position = CInt(mintCurrentRecord)
             ' This uses the same format as objDataset1_PositionChanged; position 0 of 3 shows
             ' "1 of  3".
             lblNavLocation.Text = ((Me.BindingContext(objDataset1, "SolderMasks").Position + 1).ToString & " of  " & (Me.BindingContext(objDataset1, "SolderMasks").Count.ToString))
@@ -312,9 +312,9 @@ Partial Public Class frmDataSolderMasks
             If TypeOf MyControl Is TextBox Then
                 WhatControl = CType(MyControl, TextBox)
 
-                ' At this point the only empty boxes left are the required numeric ones
-                ' already flagged above.
-                If WhatControl.Text <> "" Then
+                ' Only numeric text is checked; the only empty boxes left are the required
+                ' numeric ones already flagged above.
+                If IsNumeric(WhatControl.Text) Then
                     strValidationBox = WhatControl.Name
 
                     If strValidationBox = "editDielectricConstant" Then

@@ -275,6 +275,9 @@ Public Class frmMaterialsLibrary
         Dim myEx As Exception
         Dim Form As String
         Form = TabControl1.SelectedTab.Name
+        ' dvSelection is a single view shared by every tab, so only one table can be filtered at
+        ' a time: a grid still showing it goes back to its saved source first.
+        If mobjOldDataGrid IsNot Nothing AndAlso mobjOldDataGrid.DataSource Is dvSelection Then mobjOldDataGrid.DataSource = mobjOldDataSource
         Select Case Form
             Case "tbpFoils"
                 arlFields = MaterialsLibrary.MakeColumnInternalNameArray(Constants.Files.Foils)
@@ -284,8 +287,6 @@ Public Class frmMaterialsLibrary
                 ' view. Both Clear Filter and the failure branch below restore exactly this pair.
                 mobjOldDataGrid = dgFoils
                 mobjOldDataSource = dgFoils.DataSource
-                ' dvSelection is a single view shared by every tab, so only one table can be
-                ' filtered at a time. Filtering a second tab overwrites the saved grid and source.
                 dgFoils.DataSource = dvSelection
             Case "tbpRCC"
                 arlFields = MaterialsLibrary.MakeColumnInternalNameArray(Constants.Files.RCCs)
@@ -361,8 +362,8 @@ Public Class frmMaterialsLibrary
 
     ''' <summary>
     ''' Returns True when the caller may go ahead: either the user chose to save and the save dialog
-    ''' was shown, or the user chose to discard. Returns False on Cancel. In both True cases the
-    ''' changed flag is reset.
+    ''' was shown (unless saving is locked, as the Save button is), or the user chose to discard.
+    ''' Returns False on Cancel. In both True cases the changed flag is reset.
     ''' </summary>
     Private Function QuerySaveLibrary() As Boolean
         Dim result As DialogResult
@@ -371,7 +372,7 @@ Public Class frmMaterialsLibrary
         result = CType(MsgBox(rmMessageText.GetString("LibraryContentsChanged"), MsgBoxStyle.YesNoCancel), DialogResult)
         Select Case result
             Case DialogResult.Yes
-                MaterialsLibrary.SaveLibrary_WithDialog()
+                If tlbbtnSaveLibrary.Enabled Then MaterialsLibrary.SaveLibrary_WithDialog()
                 mblnLibraryChanged = False
                 Return (True)
             Case DialogResult.No
@@ -580,8 +581,8 @@ Public Class frmMaterialsLibrary
             If hti.Type = DataGrid.HitTestType.Cell Then
                 Dim myBindingManagerBase As BindingManagerBase = Me.dgFoils.BindingContext(MaterialsLibrary.Foils)
                 ' By the time MouseUp fires, the grid has already moved its current cell to the
-                ' clicked row. This index is the record the dialog opens.
-                Dim intRecord As Integer = dgFoils.CurrentRowIndex
+                ' clicked row. Its place in the table is the record the dialog opens.
+                Dim intRecord As Integer = TableRowIndex(dgFoils)
                 myForm.CurrentRecord = intRecord
                 myForm.DataSet = MaterialsLibrary
                 myForm.ShowDialog()
@@ -602,6 +603,15 @@ Public Class frmMaterialsLibrary
             End If
         End If
     End Sub
+
+    ''' <summary>
+    ''' The place in its table of the grid's current row; a sorted or filtered view shows it
+    ''' elsewhere.
+    ''' </summary>
+    Private Function TableRowIndex(ByVal dgGrid As DataGrid) As Integer
+        Dim rowCurrent As DataRow = CType(dgGrid.BindingContext(dgGrid.DataSource).Current, DataRowView).Row
+        Return rowCurrent.Table.Rows.IndexOf(rowCurrent)
+    End Function
 
     Private Sub Grid_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgCoverlays.MouseEnter, dgCores.MouseEnter, dgIdents.MouseEnter, dgPeelables.MouseEnter, dgPrePreg.MouseEnter, dgRCC.MouseEnter, dgSolderMasks.MouseEnter
         StatusBarPanel1.Text = rmfrmText.GetString("ClickDoubleClick")
@@ -628,7 +638,7 @@ Public Class frmMaterialsLibrary
             If hti.Type = DataGrid.HitTestType.Cell Then
                 Dim myForm As New frmDataCores
                 Dim myBindingManagerBase As BindingManagerBase = Me.dgCores.BindingContext(MaterialsLibrary.Cores)
-                Dim intRecord As Integer = dgCores.CurrentRowIndex
+                Dim intRecord As Integer = TableRowIndex(dgCores)
                 myForm.CurrentRecord = intRecord
                 myForm.DataSet = MaterialsLibrary
                 myForm.ShowDialog()
@@ -662,7 +672,7 @@ Public Class frmMaterialsLibrary
             If hti.Type = DataGrid.HitTestType.Cell Then
                 Dim myForm As New frmDataCoverlays
                 Dim myBindingManagerBase As BindingManagerBase = Me.dgCoverlays.BindingContext(MaterialsLibrary.Coverlays)
-                Dim intRecord As Integer = dgCoverlays.CurrentRowIndex
+                Dim intRecord As Integer = TableRowIndex(dgCoverlays)
                 myForm.CurrentRecord = intRecord
                 myForm.DataSet = MaterialsLibrary
                 myForm.ShowDialog()
@@ -696,7 +706,7 @@ Public Class frmMaterialsLibrary
             If hti.Type = DataGrid.HitTestType.Cell Then
                 Dim myForm As New frmDataIdents
                 Dim myBindingManagerBase As BindingManagerBase = Me.dgIdents.BindingContext(MaterialsLibrary.Idents)
-                Dim intRecord As Integer = dgIdents.CurrentRowIndex
+                Dim intRecord As Integer = TableRowIndex(dgIdents)
                 myForm.CurrentRecord = intRecord
                 myForm.DataSet = MaterialsLibrary
                 myForm.ShowDialog()
@@ -730,7 +740,7 @@ Public Class frmMaterialsLibrary
             If hti.Type = DataGrid.HitTestType.Cell Then
                 Dim myForm As New frmDataPeelables
                 Dim myBindingManagerBase As BindingManagerBase = Me.dgPeelables.BindingContext(MaterialsLibrary.Peelables)
-                Dim intRecord As Integer = dgPeelables.CurrentRowIndex
+                Dim intRecord As Integer = TableRowIndex(dgPeelables)
                 myForm.CurrentRecord = intRecord
                 myForm.DataSet = MaterialsLibrary
                 myForm.ShowDialog()
@@ -764,7 +774,7 @@ Public Class frmMaterialsLibrary
             If hti.Type = DataGrid.HitTestType.Cell Then
                 Dim myForm As New frmDataPrePreg
                 Dim myBindingManagerBase As BindingManagerBase = Me.dgPrePreg.BindingContext(MaterialsLibrary.PrePreg)
-                Dim intRecord As Integer = dgPrePreg.CurrentRowIndex
+                Dim intRecord As Integer = TableRowIndex(dgPrePreg)
                 myForm.CurrentRecord = intRecord
                 myForm.DataSet = MaterialsLibrary
                 myForm.ShowDialog()
@@ -798,7 +808,7 @@ Public Class frmMaterialsLibrary
             If hti.Type = DataGrid.HitTestType.Cell Then
                 Dim myForm As New frmDataRCC
                 Dim myBindingManagerBase As BindingManagerBase = Me.dgRCC.BindingContext(MaterialsLibrary.RCC)
-                Dim intRecord As Integer = dgRCC.CurrentRowIndex
+                Dim intRecord As Integer = TableRowIndex(dgRCC)
                 myForm.CurrentRecord = intRecord
                 myForm.DataSet = MaterialsLibrary
                 myForm.ShowDialog()
@@ -832,7 +842,7 @@ Public Class frmMaterialsLibrary
             If hti.Type = DataGrid.HitTestType.Cell Then
                 Dim myForm As New frmDataSolderMasks
                 Dim myBindingManagerBase As BindingManagerBase = Me.dgSolderMasks.BindingContext(MaterialsLibrary.SolderMasks)
-                Dim intRecord As Integer = dgSolderMasks.CurrentRowIndex
+                Dim intRecord As Integer = TableRowIndex(dgSolderMasks)
                 myForm.CurrentRecord = intRecord
                 myForm.DataSet = MaterialsLibrary
                 myForm.ShowDialog()
@@ -921,6 +931,7 @@ Public Class frmMaterialsLibrary
         End If
 
         If intOK = Windows.Forms.DialogResult.Cancel Then
+            MaterialsLibrary.GlobalUnits = myUnits
             Exit Sub
         End If
 

@@ -21,6 +21,7 @@ Public Class DetailDialogTests
             "<RCC>" & Extras & "<Description>R1</Description><CuThickness>17.78</CuThickness>" & Dielectric & "<ID>1</ID></RCC>" & _
             "<Foils>" & Extras & "<Description>F1</Description><CuThickness>35.56</CuThickness><ID>1</ID></Foils>" & _
             "<SolderMasks>" & Extras & "<Description>S1</Description><MaskThickness>25.4</MaskThickness><DielectricConstant>3.5</DielectricConstant><Colour>Green</Colour><ID>1</ID></SolderMasks>" & _
+            "<SolderMasks>" & Extras & "<Description>S2</Description><MaskThickness>25.4</MaskThickness><DielectricConstant>3.5</DielectricConstant><Colour>Red</Colour><ID>2</ID></SolderMasks>" & _
             "<Idents>" & Extras & "<Description>I1</Description><InkThickness>25.4</InkThickness><Colour>White</Colour><ID>1</ID></Idents>" & _
             "<Peelables>" & Extras & "<Description>L1</Description><InkThickness>254</InkThickness><Colour>Blue</Colour><ID>1</ID></Peelables>" & _
             "<Coverlays>" & Extras & "<Description>V1</Description><BaseThickness>25.4</BaseThickness><FinishedThickness>50.8</FinishedThickness><DielectricConstant>3.4</DielectricConstant><ID>1</ID></Coverlays>"), True)
@@ -126,6 +127,61 @@ Public Class DetailDialogTests
                                                                     Click(f, "btnOK")
                                                                 End Sub)
                            Assert.Equal(1.0, CDbl(ShownTable(frmMain, strTabPage).Rows(0)(strBox.Substring(4))))
+                       Finally
+                           CloseLibrary(frmMain)
+                       End Try
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheSolderMaskDialogOpensOnTheClickedRow()
+        OnUiThread(Sub()
+                       Dim frmMain As frmMaterialsLibrary = OpenLibrary()
+                       Try
+                           ClickGridRow(frmMain, "tbpSoldermasks", 1, Sub(f)
+                                                                          Assert.Equal("2 of  2", FindControl(f, "lblNavLocation").Text)
+                                                                          Assert.Equal("S2", FindControl(f, "editDescription").Text)
+                                                                          Click(f, "btnOK")
+                                                                      End Sub)
+                       Finally
+                           CloseLibrary(frmMain)
+                       End Try
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A row clicked in a sorted grid opens its own record, not the one at its place in the view.
+    ''' </summary>
+    <Fact>
+    Public Sub ARowOfASortedGridOpensItsOwnRecord()
+        OnUiThread(Sub()
+                       Dim frmMain As frmMaterialsLibrary = OpenLibrary()
+                       Try
+                           ShownTable(frmMain, "tbpCores").DefaultView.Sort = "UpperCuThickness"
+                           ClickGridRow(frmMain, "tbpCores", 0, Sub(f)
+                                                                    Assert.Equal("C2", FindControl(f, "editDescription").Text)
+                                                                    Click(f, "btnOK")
+                                                                End Sub)
+                       Finally
+                           CloseLibrary(frmMain)
+                       End Try
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Letters in a prepreg thickness box are not taken and don't stop the dialog.
+    ''' </summary>
+    <Fact>
+    Public Sub LettersInAPrepregThicknessAreNotTaken()
+        OnUiThread(Sub()
+                       Dim frmMain As frmMaterialsLibrary = OpenLibrary()
+                       Try
+                           ClickGridRow(frmMain, "tbpPrepregs", 0, Sub(f)
+                                                                       TypeInto(f, "editFinishedThickness", "abc")
+                                                                       Click(f, "btnNavPrev")
+                                                                       Click(f, "btnOK")
+                                                                   End Sub)
+                           Assert.Equal(127.0, frmMain.MaterialsLibrary.PrePreg(0).FinishedThickness)
                        Finally
                            CloseLibrary(frmMain)
                        End Try

@@ -12,6 +12,22 @@ Public Class GridViewTests
         objFilter.thisDataSet.Tables(Constants.TABLES.Internal).Rows.Add(New Object() {strField, strOperand, strCriteria, strLogic})
     End Sub
 
+    ''' <summary>
+    ''' Answers the filter dialog that the Filter button opens with one condition, and returns the
+    ''' messages it showed.
+    ''' </summary>
+    Private Shared Function AnswerFilter(ByVal frmMain As Form, ByVal intField As Integer, ByVal strOperand As String, ByVal strCriteria As String) As ArrayList
+        Dim arlMessages As ArrayList = Nothing
+        AnswerDialogs(Of frmFilterString)(Sub(f)
+                                              CType(FindControl(f, "cmbField"), ComboBox).SelectedIndex = intField
+                                              CType(FindControl(f, "cmbOperand"), ComboBox).SelectedItem = strOperand
+                                              FindControl(f, "cmbCriteria").Text = strCriteria
+                                              CType(FindControl(f, "cmbAND"), ComboBox).SelectedIndex = 0
+                                              arlMessages = AnswerMessageBoxes("No", Sub() CType(FindControl(f, "btnOK"), Button).PerformClick())
+                                          End Sub, Sub() ClickToolBarButton(frmMain, 13))
+        Return arlMessages
+    End Function
+
     <Fact>
     Public Sub FilterPairsMakeALocalTextAndAnInternalRowFilter()
         StartProgram()
@@ -62,15 +78,7 @@ Public Class GridViewTests
                        objLibrary.LoadLibrary(WriteLibrary(TwoFoils), True)
                        Dim frmMain As frmMaterialsLibrary = ShowMainWindow(objLibrary)
                        Dim dgFoils As DataGrid = CType(FindControl(frmMain, "tbpFoils").Controls(0), DataGrid)
-                       Dim arlMessages As ArrayList = Nothing
-                       AnswerDialogs(Of frmFilterString)(Sub(f)
-                                                             CType(FindControl(f, "cmbField"), ComboBox).SelectedIndex = 4
-                                                             CType(FindControl(f, "cmbOperand"), ComboBox).SelectedItem = ">"
-                                                             FindControl(f, "cmbCriteria").Text = "20"
-                                                             CType(FindControl(f, "cmbAND"), ComboBox).SelectedIndex = 0
-                                                             arlMessages = AnswerMessageBoxes("No", Sub() CType(FindControl(f, "btnOK"), Button).PerformClick())
-                                                         End Sub, Sub() ClickToolBarButton(frmMain, 13))
-                       Assert.Equal(1, arlMessages.Count)
+                       Assert.Equal(1, AnswerFilter(frmMain, 4, ">", "20").Count)
                        Dim dvShown As DataView = CType(dgFoils.DataSource, DataView)
                        Assert.Equal(1, dvShown.Count)
                        Assert.Equal("One", dvShown(0)("Description"))
@@ -149,6 +157,55 @@ Public Class GridViewTests
                        Finally
                            arlFoils.Clear()
                            arlFoils.AddRange(arlDefault)
+                       End Try
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A filter on a second tab puts the first tab's grid back to its own rows; Clear filter then
+    ''' restores the second.
+    ''' </summary>
+    <Fact>
+    Public Sub AFilterOnASecondTabGivesTheFirstItsRowsBack()
+        OnUiThread(Sub()
+                       StartProgram()
+                       Dim objLibrary As New MaterialsLibrary
+                       objLibrary.LoadLibrary(WriteLibrary(TwoFoils & "<Cores><Description>C1</Description><BaseThickness>100</BaseThickness><FinishedThickness>110</FinishedThickness><UpperCuThickness>35</UpperCuThickness><LowerCuThickness>35</LowerCuThickness><Tolerance>10</Tolerance><ID>1</ID></Cores>"), True)
+                       Dim frmMain As frmMaterialsLibrary = ShowMainWindow(objLibrary)
+                       AnswerFilter(frmMain, 4, ">", "20")
+                       CType(FindControl(frmMain, "TabControl1"), TabControl).SelectedTab = CType(FindControl(frmMain, "tbpCores"), TabPage)
+                       AnswerFilter(frmMain, 2, "=", "C1")
+                       Assert.Equal(2, ShownTable(frmMain, "tbpFoils").Rows.Count)
+                       ClickToolBarButton(frmMain, 14)
+                       Assert.Equal(1, ShownTable(frmMain, "tbpCores").Rows.Count)
+                       frmMain.Close()
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Load columns takes an empty list as empty, and reports a file that names an unknown column
+    ''' or holds no order line, leaving the order as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub LoadColumnsTakesAnEmptyListAndRefusesUnknownNames()
+        OnUiThread(Sub()
+                       StartProgram()
+                       Dim arlIdents As ArrayList = CSTIdent.sColumnOrderArray
+                       Dim arlDefault As New ArrayList(arlIdents)
+                       Dim arlFoils As New ArrayList(CSTFoil.sColumnOrderArray)
+                       Try
+                           Dim frmMain As frmMaterialsLibrary = ShowMainWindow(New MaterialsLibrary)
+                           AnswerFileDialogs(New String() {WriteFile("IdentInks=" & vbCrLf, ".mlc")}, Sub() ClickToolBarButton(frmMain, 11))
+                           Assert.Equal(0, arlIdents.Count)
+                           For Each strText As String In New String() {"Foils=Bogus,Type", "Foils"}
+                               Dim strFile As String = WriteFile(strText & vbCrLf, ".mlc")
+                               Dim arlMessages As ArrayList = AnswerMessageBoxes("OK", Sub() AnswerFileDialogs(New String() {strFile}, Sub() ClickToolBarButton(frmMain, 11)))
+                               Assert.Equal(1, arlMessages.Count)
+                               Assert.Equal(arlFoils, CSTFoil.sColumnOrderArray)
+                           Next
+                           frmMain.Close()
+                       Finally
+                           arlIdents.AddRange(arlDefault)
                        End Try
                    End Sub)
     End Sub

@@ -138,4 +138,28 @@ Public Class ImportExportTests
         Assert.False(PMLMaterial.TestRowForDelimiter(objLibrary.Cores(0), Constants.Files.Cores, ";"))
     End Sub
 
+    ''' <summary>
+    ''' Cancelling the export dialog shown again after a refused delimiter puts the units back.
+    ''' </summary>
+    <Fact>
+    Public Sub ARefusedExportPutsTheUnitsBack()
+        OnUiThread(Sub()
+                       StartProgram()
+                       Dim frmMain As frmMaterialsLibrary = ShowMainWindow(FullLibrary())
+                       frmMain.MaterialsLibrary.Foils(0).Note1 = "a,b"
+                       Dim arlMessages As ArrayList = Nothing
+                       AnswerDialogs(Of frmExportLibrary)(Sub(f)
+                                                              If f.Delimiter = "," AndAlso f.LibraryUnits = Units.eUnits.Micron Then
+                                                                  CType(FindControl(f, "rbMils"), RadioButton).Checked = True
+                                                                  Click(f, "btnOK")
+                                                              Else
+                                                                  Click(f, "btnCancel")
+                                                              End If
+                                                          End Sub, Sub() arlMessages = AnswerMessageBoxes("OK", Sub() ClickToolBarButton(frmMain, 7)))
+                       Assert.Equal(1, arlMessages.Count)
+                       Assert.Equal(Units.eUnits.Micron, MaterialsLibrary.GlobalUnits)
+                       frmMain.Close()
+                   End Sub)
+    End Sub
+
 End Class

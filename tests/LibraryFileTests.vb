@@ -157,4 +157,30 @@ Public Class LibraryFileTests
                    End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A save-locked library is not written when the user answers Yes to saving the changes.
+    ''' </summary>
+    <Fact>
+    Public Sub ASaveLockedLibraryIsNotWrittenFromTheSavePrompt()
+        OnUiThread(Sub()
+                       StartProgram()
+                       Dim objLibrary As New MaterialsLibrary
+                       objLibrary.LoadLibrary(WriteLibrary("<Foils><Description>F1</Description><CuThickness>35</CuThickness><Tolerance>10</Tolerance><ID>1</ID></Foils>"), True)
+                       Dim strFile As String = NewFileName()
+                       Try
+                           frmMaterialsLibrary.PasswordRequiredSave = True
+                           Dim frmMain As frmMaterialsLibrary = ShowMainWindow(objLibrary)
+                           ClickGridRow(frmMain, "tbpFoils", 0, Sub(f)
+                                                                    TypeInto(f, "editDescription", "F2")
+                                                                    Click(f, "btnOK")
+                                                                End Sub)
+                           AnswerFileDialogs(New String() {strFile}, Sub() AnswerMessageBoxes("Yes", Sub() ClickToolBarButton(frmMain, 2)))
+                           Assert.False(System.IO.File.Exists(strFile))
+                           frmMain.Close()
+                       Finally
+                           frmMaterialsLibrary.PasswordRequiredSave = False
+                       End Try
+                   End Sub)
+    End Sub
+
 End Class
