@@ -114,23 +114,9 @@ Partial Public Class Dataset1
         MyBase.Tables.Add(Me.tableFile)
     End Sub
     
-    Public Delegate Sub FoilsRowChangeEventHandler(ByVal sender As Object, ByVal e As FoilsRowChangeEvent)
-    
-    Public Delegate Sub RCCRowChangeEventHandler(ByVal sender As Object, ByVal e As RCCRowChangeEvent)
-    
     Public Delegate Sub PrePregRowChangeEventHandler(ByVal sender As Object, ByVal e As PrePregRowChangeEvent)
     
     Public Delegate Sub CoresRowChangeEventHandler(ByVal sender As Object, ByVal e As CoresRowChangeEvent)
-    
-    Public Delegate Sub SolderMasksRowChangeEventHandler(ByVal sender As Object, ByVal e As SolderMasksRowChangeEvent)
-    
-    Public Delegate Sub IdentsRowChangeEventHandler(ByVal sender As Object, ByVal e As IdentsRowChangeEvent)
-    
-    Public Delegate Sub PeelablesRowChangeEventHandler(ByVal sender As Object, ByVal e As PeelablesRowChangeEvent)
-    
-    Public Delegate Sub CoverlaysRowChangeEventHandler(ByVal sender As Object, ByVal e As CoverlaysRowChangeEvent)
-    
-    Public Delegate Sub FileRowChangeEventHandler(ByVal sender As Object, ByVal e As FileRowChangeEvent)
     
     Partial Public Class PrePregDataTable
         Inherits Global.System.Data.DataTable
@@ -1116,9 +1102,6 @@ Partial Public Class Dataset1
         
         Private columnID As Global.System.Data.DataColumn
         
-        
-        Public Event CoresRowChanged As CoresRowChangeEventHandler
-        
         Public Sub New()
             MyBase.New
             Me.TableName = "Cores"
@@ -1208,12 +1191,6 @@ Partial Public Class Dataset1
         Public ReadOnly Property ZAxisExpansionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnZAxisExpansion
-            End Get
-        End Property
-        
-        Public ReadOnly Property ExcessResinColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnExcessResin
             End Get
         End Property
         
@@ -1439,30 +1416,6 @@ Partial Public Class Dataset1
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(CoresRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent CoresRowChanged(Me, New CoresRowChangeEvent(CType(e.Row,CoresRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent CoresRowChanging(Me, New CoresRowChangeEvent(CType(e.Row,CoresRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent CoresRowDeleted(Me, New CoresRowChangeEvent(CType(e.Row,CoresRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent CoresRowDeleting(Me, New CoresRowChangeEvent(CType(e.Row,CoresRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveCoresRow(ByVal row As CoresRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
     '''<summary>
@@ -1658,19 +1611,6 @@ Partial Public Class Dataset1
             End Get
             Set
                 Me(Me.tableCores.ZAxisExpansionColumn) = value
-            End Set
-        End Property
-        
-        Public Property ExcessResin() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tableCores.ExcessResinColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCores.ExcessResinColumn) = value
             End Set
         End Property
         
@@ -1890,28 +1830,6 @@ Partial Public Class Dataset1
     <Global.System.Diagnostics.DebuggerStepThrough()>  _
     Public Class CoresRowChangeEvent
         Inherits Global.System.EventArgs
-        
-        Private eventRow As CoresRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        Public Sub New(ByVal row As CoresRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-        
-        Public ReadOnly Property Row() As CoresRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
     
     
@@ -1919,14 +1837,6 @@ Partial Public Class Dataset1
     Partial Public Class FoilsDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
-        
-        Public Event FoilsRowChanging As FoilsRowChangeEventHandler
-        
-        Public Event FoilsRowChanged As FoilsRowChangeEventHandler
-        
-        Public Event FoilsRowDeleting As FoilsRowChangeEventHandler
-        
-        Public Event FoilsRowDeleted As FoilsRowChangeEventHandler
         
         Private columnSupplier As Global.System.Data.DataColumn
         
@@ -2181,30 +2091,6 @@ Partial Public Class Dataset1
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(FoilsRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent FoilsRowChanged(Me, New FoilsRowChangeEvent(CType(e.Row,FoilsRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent FoilsRowChanging(Me, New FoilsRowChangeEvent(CType(e.Row,FoilsRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent FoilsRowDeleted(Me, New FoilsRowChangeEvent(CType(e.Row,FoilsRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent FoilsRowDeleting(Me, New FoilsRowChangeEvent(CType(e.Row,FoilsRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveFoilsRow(ByVal row As FoilsRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
     '''<summary>
@@ -2479,48 +2365,10 @@ Partial Public Class Dataset1
         End Function
     End Class
     
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.Diagnostics.DebuggerStepThrough()>  _
-    Public Class FoilsRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As FoilsRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        Public Sub New(ByVal row As FoilsRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-        
-        Public ReadOnly Property Row() As FoilsRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-    
     <Global.System.Diagnostics.DebuggerStepThrough()>  _
     Partial Public Class RCCDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
-        
-        Public Event RCCRowChanging As RCCRowChangeEventHandler
-        
-        Public Event RCCRowChanged As RCCRowChangeEventHandler
-        
-        Public Event RCCRowDeleting As RCCRowChangeEventHandler
-        
-        Public Event RCCRowDeleted As RCCRowChangeEventHandler
         
         Private columnSupplier As Global.System.Data.DataColumn
         
@@ -2863,30 +2711,6 @@ Partial Public Class Dataset1
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(RCCRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent RCCRowChanged(Me, New RCCRowChangeEvent(CType(e.Row,RCCRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent RCCRowChanging(Me, New RCCRowChangeEvent(CType(e.Row,RCCRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent RCCRowDeleted(Me, New RCCRowChangeEvent(CType(e.Row,RCCRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent RCCRowDeleting(Me, New RCCRowChangeEvent(CType(e.Row,RCCRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveRCCRow(ByVal row As RCCRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
     '''<summary>
@@ -3261,48 +3085,10 @@ Partial Public Class Dataset1
         End Function
     End Class
     
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.Diagnostics.DebuggerStepThrough()>  _
-    Public Class RCCRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As RCCRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        Public Sub New(ByVal row As RCCRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-        
-        Public ReadOnly Property Row() As RCCRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-    
     <Global.System.Diagnostics.DebuggerStepThrough()>  _
     Partial Public Class SolderMasksDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
-        
-        Public Event SolderMasksRowChanging As SolderMasksRowChangeEventHandler
-        
-        Public Event SolderMasksRowChanged As SolderMasksRowChangeEventHandler
-        
-        Public Event SolderMasksRowDeleting As SolderMasksRowChangeEventHandler
-        
-        Public Event SolderMasksRowDeleted As SolderMasksRowChangeEventHandler
         
         Private columnSupplier As Global.System.Data.DataColumn
         
@@ -3567,30 +3353,6 @@ Partial Public Class Dataset1
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(SolderMasksRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent SolderMasksRowChanged(Me, New SolderMasksRowChangeEvent(CType(e.Row,SolderMasksRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent SolderMasksRowChanging(Me, New SolderMasksRowChangeEvent(CType(e.Row,SolderMasksRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent SolderMasksRowDeleted(Me, New SolderMasksRowChangeEvent(CType(e.Row,SolderMasksRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent SolderMasksRowDeleting(Me, New SolderMasksRowChangeEvent(CType(e.Row,SolderMasksRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveSolderMasksRow(ByVal row As SolderMasksRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
     '''<summary>
@@ -3874,48 +3636,10 @@ Partial Public Class Dataset1
         End Function
     End Class
     
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.Diagnostics.DebuggerStepThrough()>  _
-    Public Class SolderMasksRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As SolderMasksRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        Public Sub New(ByVal row As SolderMasksRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-        
-        Public ReadOnly Property Row() As SolderMasksRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-    
     <Global.System.Diagnostics.DebuggerStepThrough()>  _
     Partial Public Class IdentsDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
-        
-        Public Event IdentsRowChanging As IdentsRowChangeEventHandler
-        
-        Public Event IdentsRowChanged As IdentsRowChangeEventHandler
-        
-        Public Event IdentsRowDeleting As IdentsRowChangeEventHandler
-        
-        Public Event IdentsRowDeleted As IdentsRowChangeEventHandler
         
         Private columnSupplier As Global.System.Data.DataColumn
         
@@ -4169,30 +3893,6 @@ Partial Public Class Dataset1
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(IdentsRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent IdentsRowChanged(Me, New IdentsRowChangeEvent(CType(e.Row,IdentsRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent IdentsRowChanging(Me, New IdentsRowChangeEvent(CType(e.Row,IdentsRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent IdentsRowDeleted(Me, New IdentsRowChangeEvent(CType(e.Row,IdentsRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent IdentsRowDeleting(Me, New IdentsRowChangeEvent(CType(e.Row,IdentsRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveIdentsRow(ByVal row As IdentsRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
     '''<summary>
@@ -4463,48 +4163,10 @@ Partial Public Class Dataset1
         End Function
     End Class
     
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.Diagnostics.DebuggerStepThrough()>  _
-    Public Class IdentsRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As IdentsRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        Public Sub New(ByVal row As IdentsRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-        
-        Public ReadOnly Property Row() As IdentsRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-    
     <Global.System.Diagnostics.DebuggerStepThrough()>  _
     Partial Public Class PeelablesDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
-        
-        Public Event PeelablesRowChanging As PeelablesRowChangeEventHandler
-        
-        Public Event PeelablesRowChanged As PeelablesRowChangeEventHandler
-        
-        Public Event PeelablesRowDeleting As PeelablesRowChangeEventHandler
-        
-        Public Event PeelablesRowDeleted As PeelablesRowChangeEventHandler
         
         Private columnSupplier As Global.System.Data.DataColumn
         
@@ -4758,30 +4420,6 @@ Partial Public Class Dataset1
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(PeelablesRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent PeelablesRowChanged(Me, New PeelablesRowChangeEvent(CType(e.Row,PeelablesRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent PeelablesRowChanging(Me, New PeelablesRowChangeEvent(CType(e.Row,PeelablesRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent PeelablesRowDeleted(Me, New PeelablesRowChangeEvent(CType(e.Row,PeelablesRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent PeelablesRowDeleting(Me, New PeelablesRowChangeEvent(CType(e.Row,PeelablesRow), e.Action))
-        End Sub
-        
-        Public Sub RemovePeelablesRow(ByVal row As PeelablesRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
     '''<summary>
@@ -5052,48 +4690,10 @@ Partial Public Class Dataset1
         End Function
     End Class
     
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.Diagnostics.DebuggerStepThrough()>  _
-    Public Class PeelablesRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As PeelablesRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        Public Sub New(ByVal row As PeelablesRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-        
-        Public ReadOnly Property Row() As PeelablesRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-    
     <Global.System.Diagnostics.DebuggerStepThrough()>  _
     Partial Public Class CoverlaysDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
-        
-        Public Event CoverlaysRowChanging As CoverlaysRowChangeEventHandler
-        
-        Public Event CoverlaysRowChanged As CoverlaysRowChangeEventHandler
-        
-        Public Event CoverlaysRowDeleting As CoverlaysRowChangeEventHandler
-        
-        Public Event CoverlaysRowDeleted As CoverlaysRowChangeEventHandler
         
         Private columnSupplier As Global.System.Data.DataColumn
         
@@ -5358,30 +4958,6 @@ Partial Public Class Dataset1
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(CoverlaysRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent CoverlaysRowChanged(Me, New CoverlaysRowChangeEvent(CType(e.Row,CoverlaysRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent CoverlaysRowChanging(Me, New CoverlaysRowChangeEvent(CType(e.Row,CoverlaysRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent CoverlaysRowDeleted(Me, New CoverlaysRowChangeEvent(CType(e.Row,CoverlaysRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent CoverlaysRowDeleting(Me, New CoverlaysRowChangeEvent(CType(e.Row,CoverlaysRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveCoverlaysRow(ByVal row As CoverlaysRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
     '''<summary>
@@ -5665,48 +5241,9 @@ Partial Public Class Dataset1
         End Function
     End Class
     
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.Diagnostics.DebuggerStepThrough()>  _
-    Public Class CoverlaysRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As CoverlaysRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        Public Sub New(ByVal row As CoverlaysRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-        
-        Public ReadOnly Property Row() As CoverlaysRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-    
     <Global.System.Diagnostics.DebuggerStepThrough()>  _
     Partial Public Class FileDataTable
         Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
-        
-        Public Event FileRowChanging As FileRowChangeEventHandler
-        
-        Public Event FileRowChanged As FileRowChangeEventHandler
-        
-        Public Event FileRowDeleting As FileRowChangeEventHandler
-        
-        Public Event FileRowDeleted As FileRowChangeEventHandler
         
         Private columnVersion As Global.System.Data.DataColumn
         
@@ -5740,10 +5277,6 @@ Partial Public Class Dataset1
             Me.Rows.Add(row)
         End Sub
         
-        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-        
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As FileDataTable = CType(MyBase.Clone,FileDataTable)
             cln.InitVars
@@ -5774,30 +5307,6 @@ Partial Public Class Dataset1
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(FileRow)
         End Function
-        
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent FileRowChanged(Me, New FileRowChangeEvent(CType(e.Row,FileRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent FileRowChanging(Me, New FileRowChangeEvent(CType(e.Row,FileRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent FileRowDeleted(Me, New FileRowChangeEvent(CType(e.Row,FileRow), e.Action))
-        End Sub
-        
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent FileRowDeleting(Me, New FileRowChangeEvent(CType(e.Row,FileRow), e.Action))
-        End Sub
-        
-        Public Sub RemoveFileRow(ByVal row As FileRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
     '''<summary>
@@ -5825,36 +5334,6 @@ Partial Public Class Dataset1
             Set
                 Me(Me.tableFile.VersionColumn) = value
             End Set
-        End Property
-    End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.Diagnostics.DebuggerStepThrough()>  _
-    Public Class FileRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As FileRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        Public Sub New(ByVal row As FileRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-        
-        Public ReadOnly Property Row() As FileRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
         End Property
     End Class
 End Class
