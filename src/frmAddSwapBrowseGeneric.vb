@@ -629,10 +629,8 @@ Public Class frmAddSwapBrowseGeneric
                Else
                   objMaterial.Copper(CSTMaterial.CopperLayers.UpperCopper).LayerType = CST_ClassConstants.LAYERTYPE.LT_POST_IN
                End If
-               If Not (objMaterial.Copper(CSTMaterial.CopperLayers.LowerCopper) Is Nothing And _
-               _CStackUp.StackUpCollection(_CStackUp.SelectedMaterialIndex).Copper(CSTMaterial.CopperLayers.LowerCopper) Is Nothing Or _
-               objMaterial.Copper(CSTMaterial.CopperLayers.UpperCopper) Is Nothing And _
-               _CStackUp.StackUpCollection(_CStackUp.SelectedMaterialIndex).Copper(CSTMaterial.CopperLayers.UpperCopper) Is Nothing) Then
+               ' The chosen copper goes to the side where the old core has its copper.
+               If DialogFrm.SetUpper = (_CStackUp.StackUpCollection(_CStackUp.SelectedMaterialIndex).Copper(CSTMaterial.CopperLayers.UpperCopper) Is Nothing) Then
                   objMaterial.ExchangeCopperParameters()
                End If
 
@@ -830,7 +828,6 @@ Public Class frmAddSwapBrowseGeneric
          ' Nothing means the filter dialog was cancelled. mstructFilter is then reset so the next
          ' filter dialog starts empty.
          If mstructFilter IsNot Nothing Then
-            dvDisplaySelection.Table = GetUnitsTable(mvarCMaterialsFile)
             CTabGrid.DataSource = dvDisplaySelection
             dvDisplaySelection.RowFilter = mstructFilter.strResults(Constants.TABLES.Internal)
             Dim blnisInFilter As Boolean = False

@@ -55,6 +55,19 @@ Public Class AddSwapBrowseTests
     End Function
 
     ''' <summary>
+    ''' Sets the filter "base thickness above 120" with the dialog's Set filter button.
+    ''' </summary>
+    Private Shared Sub SetFilter(ByVal frmDialog As frmAddSwapBrowseGeneric)
+        AnswerDialogs(Of frmFilterString)(Sub(s)
+                                              CType(FindControl(s, "cmbField"), ComboBox).SelectedIndex = 4
+                                              CType(FindControl(s, "cmbOperand"), ComboBox).SelectedItem = ">"
+                                              FindControl(s, "cmbCriteria").Text = "120"
+                                              CType(FindControl(s, "cmbAND"), ComboBox).SelectedIndex = 0
+                                              AnswerMessageBoxes("No", Sub() Click(s, "btnOK"))
+                                          End Sub, Sub() ClickToolBarButton(frmDialog, 6, "tlbAddSwapGeneric"))
+    End Sub
+
+    ''' <summary>
     ''' Shows the dialog and answers it: the grid row is chosen, then objAct runs on the dialog.
     ''' </summary>
     Private Shared Function Run(ByVal frmDialog As frmAddSwapBrowseGeneric, ByVal intRow As Integer, ByVal objAct As Action(Of frmAddSwapBrowseGeneric)) As DialogResult
@@ -67,14 +80,15 @@ Public Class AddSwapBrowseTests
     End Function
 
     <Theory>
-    <InlineData(AddAbove, False, "P1 P2 C1 P1")>
-    <InlineData(AddBelow, False, "P1 C1 P2 P1")>
-    <InlineData(AddAbove, True, "P1 P2 C1 P2 P1")>
+    <InlineData(AddAbove, False, "P2 P1 C1 P1")>
+    <InlineData(AddBelow, False, "P1 P2 C1 P1")>
+    <InlineData(AddAbove, True, "P2 P1 C1 P1 P2")>
     <InlineData(AddBelow, True, "P1 P2 C1 P2 P1")>
     Public Sub APrepregIsAddedNextToTheSelectedLayer(ByVal intButton As Integer, ByVal blnSymmetrical As Boolean, ByVal strLayers As String)
         OnUiThread(Sub()
                        Dim objLibrary As MaterialsLibrary = Library(CoreRow("C1", 35, 35))
                        Dim objStack As CSTStackUp = StackUp(objLibrary)
+                       objStack.SelectedMaterialIndex = 0
                        Dim frmDialog As New frmAddSwapBrowseGeneric(objStack, objLibrary, Constants.Files.PrePregs, "ADD", False)
                        Assert.Equal(DialogResult.OK, Run(frmDialog, 1, Sub(f)
                                                                            f.Symmetrical = blnSymmetrical
@@ -87,10 +101,12 @@ Public Class AddSwapBrowseTests
     ''' <summary>
     ''' Swapping a core with one copper for one with two coppers of different thickness asks
     ''' which copper stays a signal layer; the other becomes post-in on the side the old core had
-    ''' no copper.
+    ''' no copper, and the chosen one goes to the side the old core has its copper.
     ''' </summary>
-    <Fact>
-    Public Sub ACoreSwapAsksWhichOfTwoDifferentCoppersStaysASignalLayer()
+    <Theory>
+    <InlineData(0, 17.5, 35.0)>
+    <InlineData(1, 35.0, 17.5)>
+    Public Sub ACoreSwapAsksWhichOfTwoDifferentCoppersStaysASignalLayer(ByVal intChosen As Integer, ByVal dblUpper As Double, ByVal dblLower As Double)
         OnUiThread(Sub()
                        Dim objLibrary As MaterialsLibrary = Library(CoreRow("C1", 35, 0) & CoreRow("C2", 17.5, 35))
                        Dim objStack As CSTStackUp = StackUp(objLibrary)
@@ -98,14 +114,14 @@ Public Class AddSwapBrowseTests
                        frmDialog.MaterialName = "CSTCore"
                        Run(frmDialog, 1, Sub(f)
                                              AnswerDialogs(Of frmChooseCopper)(Sub(c)
-                                                                                   CType(FindControl(c, "lstCopper"), ListBox).SelectedIndex = 1
+                                                                                   CType(FindControl(c, "lstCopper"), ListBox).SelectedIndex = intChosen
                                                                                    Click(c, "btnOK")
                                                                                End Sub, Sub() ClickToolBarButton(f, Swap, "tlbAddSwapGeneric"))
                                          End Sub)
                        Dim objCore As CSTMaterial = objStack.StackUpCollection(1)
                        Assert.Equal("C2", objCore.Description)
-                       Assert.Equal(35.0, objCore.Copper(CSTMaterial.CopperLayers.UpperCopper).BaseThickness)
-                       Assert.Equal(17.5, objCore.Copper(CSTMaterial.CopperLayers.LowerCopper).BaseThickness)
+                       Assert.Equal(dblUpper, objCore.Copper(CSTMaterial.CopperLayers.UpperCopper).BaseThickness)
+                       Assert.Equal(dblLower, objCore.Copper(CSTMaterial.CopperLayers.LowerCopper).BaseThickness)
                        Assert.Equal(CST_ClassConstants.LAYERTYPE.LT_POST_IN, objCore.Copper(CSTMaterial.CopperLayers.LowerCopper).LayerType)
                        Assert.NotEqual(CST_ClassConstants.LAYERTYPE.LT_POST_IN, objCore.Copper(CSTMaterial.CopperLayers.UpperCopper).LayerType)
                    End Sub)
@@ -138,7 +154,8 @@ Public Class AddSwapBrowseTests
     End Sub
 
     ''' <summary>
-    ''' The auto-stack flags chosen in the dialog reach the library it was given on Apply.
+    ''' The auto-stack flags chosen in the dialog reach the library it was given on Apply, also those
+    ''' set before a filter was set.
     ''' </summary>
     <Fact>
     Public Sub AutoStackFlagsAreAppliedToTheLibrary()
@@ -149,6 +166,7 @@ Public Class AddSwapBrowseTests
                                                                            ClickToolBarButton(f, 9, "tlbAddSwapGeneric")
                                                                            Grid(f).Select(0)
                                                                            ClickToolBarButton(f, 11, "tlbAddSwapGeneric")
+                                                                           SetFilter(f)
                                                                            ClickToolBarButton(f, 13, "tlbAddSwapGeneric")
                                                                        End Sub))
                        Assert.True(objLibrary.PrePreg(0).UseInAutoStack)
@@ -167,13 +185,7 @@ Public Class AddSwapBrowseTests
                        Dim objStack As CSTStackUp = StackUp(objLibrary)
                        Run(New frmAddSwapBrowseGeneric(objStack, objLibrary, Constants.Files.PrePregs, "ADD", False), 0, _
                            Sub(f)
-                               AnswerDialogs(Of frmFilterString)(Sub(s)
-                                                                     CType(FindControl(s, "cmbField"), ComboBox).SelectedIndex = 4
-                                                                     CType(FindControl(s, "cmbOperand"), ComboBox).SelectedItem = ">"
-                                                                     FindControl(s, "cmbCriteria").Text = "120"
-                                                                     CType(FindControl(s, "cmbAND"), ComboBox).SelectedIndex = 0
-                                                                     AnswerMessageBoxes("No", Sub() Click(s, "btnOK"))
-                                                                 End Sub, Sub() ClickToolBarButton(f, 6, "tlbAddSwapGeneric"))
+                               SetFilter(f)
                                ClickToolBarButton(f, 0, "tlbAddSwapGeneric")
                            End Sub)
                        Dim intShown As Integer

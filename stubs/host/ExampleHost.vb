@@ -11,16 +11,17 @@ Imports PolarDerivedMaterials
 Module ExampleHost
 
     Function Main(ByVal args() As String) As Integer
-        If args.Length < 3 Then
+        Dim objLibrary As New MaterialsLibrary
+        Dim filFile As Constants.Files
+        If args.Length < 3 OrElse Not [Enum].TryParse(args(2), True, filFile) OrElse _
+            (args(1).ToUpper = "ASSELECT" AndAlso Not objLibrary.Tables(filFile).Columns.Contains("UseInAutoStack")) Then
             Console.WriteLine("usage: ExampleHost.exe library.mlbx ADD|SWAP|BROWSE|ASSELECT <material type> [selected layer]")
             Return 2
         End If
         SetResourceManagers.SetMyResourceManagers()
-        Dim objLibrary As New MaterialsLibrary
         objLibrary.MaterialsLibraryFilename = args(0)
         objLibrary.LoadLibrary(args(0), True)
         Dim strMode As String = args(1).ToUpper
-        Dim filFile As Constants.Files = CType([Enum].Parse(GetType(Constants.Files), args(2), True), Constants.Files)
         frmAddSwapBrowseGeneric.colFilters = New FilterCollection
 
         Dim objStack As New CSTStackUp
