@@ -21,8 +21,8 @@ Namespace PolarDerivedMaterials
 
         Public LayerType As CST_ClassConstants.LAYERTYPE = CST_ClassConstants.LAYERTYPE.LT_PLANE
         Public BaseThickness As Double
-        Public CopperCoverage As Double = 100
-        Public DataFileNames As String = ""
+        Public CopperCoverage As Double
+        Public DataFileNames As String
         Public TrackMirrored As Boolean
 
         Public Sub New(ByVal Thickness As Double)
@@ -31,10 +31,7 @@ Namespace PolarDerivedMaterials
     End Class
 
     Public Class CSTDielectric
-        Public IsolationDepth As Double
-
         Public Sub ResetIsolationDepth()
-            IsolationDepth = 0
         End Sub
     End Class
 
@@ -167,10 +164,6 @@ Namespace PolarDerivedMaterials
             "UpperCuThickness", "LowerCuThickness", "BaseThickness", "FinishedThickness", "DielectricConstant", "ResinContent", "Tg", "Td", _
             "CAFResistance", "ZAxisExpansion", "ExcessResin", "PlanesBothSides", "Tolerance", "Cost", "LeadTime", "UseInAutoStack", _
             "Note1", "Note2", "Note3", "Note4", "Note5", "Size"})
-
-        Public Sub New()
-            mCoppers = New CSTCopper(1) {}
-        End Sub
 
         Public Overrides Sub RowToObject(ByVal Row As DataRow)
             MyBase.RowToObject(Row)

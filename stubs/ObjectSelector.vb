@@ -38,10 +38,7 @@ Namespace PolarFormControl
             Controls.Add(layout)
         End Sub
 
-        Public Property SelectionMode() As SelectionMode
-            Get
-                Return lstAvailable.SelectionMode
-            End Get
+        Public WriteOnly Property SelectionMode() As SelectionMode
             Set(ByVal Value As SelectionMode)
                 lstAvailable.SelectionMode = Value
                 lstChosen.SelectionMode = Value
@@ -51,10 +48,7 @@ Namespace PolarFormControl
         ''' <summary>
         ''' The chosen items, in order. Accept writes into this same list.
         ''' </summary>
-        Public Property NewArrayList() As ArrayList
-            Get
-                Return mNewArrayList
-            End Get
+        Public WriteOnly Property NewArrayList() As ArrayList
             Set(ByVal Value As ArrayList)
                 mNewArrayList = Value
                 FillLists()
@@ -64,10 +58,7 @@ Namespace PolarFormControl
         ''' <summary>
         ''' Every item that can be chosen.
         ''' </summary>
-        Public Property OriginalArrayList() As ArrayList
-            Get
-                Return mOriginalArrayList
-            End Get
+        Public WriteOnly Property OriginalArrayList() As ArrayList
             Set(ByVal Value As ArrayList)
                 mOriginalArrayList = Value
                 FillLists()

@@ -13,9 +13,6 @@ Namespace Miscellaneous
             Metre = 4
         End Enum
 
-        Private Sub New()
-        End Sub
-
         Public Shared Function UnitDivider(ByVal Unit As eUnits) As Double
             Select Case Unit
                 Case eUnits.Mil

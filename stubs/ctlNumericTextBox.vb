@@ -29,10 +29,7 @@ Namespace PolarFormControl
             End Set
         End Property
 
-        Public Property Mask() As String
-            Get
-                Return mstrMask
-            End Get
+        Public WriteOnly Property Mask() As String
             Set(ByVal Value As String)
                 mstrMask = Value
                 ShowNumber()

@@ -110,17 +110,17 @@ Public Class DetailDialogTests
     ''' peelable dialogs too.
     ''' </summary>
     <Theory>
-    <InlineData("tbpCores", "editCost")>
-    <InlineData("tbpIdents", "editInkThickness")>
-    <InlineData("tbpPeelables", "editLeadTime")>
-    Public Sub ANegativeValueIsRefused(ByVal strTabPage As String, ByVal strBox As String)
+    <InlineData("tbpCores", "editCost", "1 of  2")>
+    <InlineData("tbpIdents", "editInkThickness", "1 of  1")>
+    <InlineData("tbpPeelables", "editLeadTime", "1 of  1")>
+    Public Sub ANegativeValueIsRefused(ByVal strTabPage As String, ByVal strBox As String, ByVal strLocation As String)
         OnUiThread(Sub()
                        Dim frmMain As frmMaterialsLibrary = OpenLibrary()
                        Try
                            ClickGridRow(frmMain, strTabPage, 0, Sub(f)
                                                                     TypeInto(f, strBox, "-1")
                                                                     Click(f, "btnAdd")
-                                                                    Assert.Equal("1 of  1", FindControl(f, "lblNavLocation").Text.Replace("2", "1"))
+                                                                    Assert.Equal(strLocation, FindControl(f, "lblNavLocation").Text)
                                                                     Assert.Equal("The value must be positive", ErrorText(f, strBox))
                                                                     TypeInto(f, strBox, "1")
                                                                     Click(f, "btnOK")

@@ -81,37 +81,38 @@ Public Class GridViewTests
     End Sub
 
     ''' <summary>
-    ''' The column dialog writes the chosen order into the list it is given on OK, and leaves it
-    ''' alone on Cancel.
+    ''' The Columns button opens the column dialog on the Foils grid with its column order; a
+    ''' column moved into the chosen list and OK style the grid in the chosen order.
     ''' </summary>
     <Fact>
-    Public Sub TheColumnDialogChangesTheListOnlyOnOK()
+    Public Sub TheColumnsChosenInTheColumnDialogStyleTheGrid()
         OnUiThread(Sub()
                        StartProgram()
-                       Dim objLibrary As New MaterialsLibrary
-                       For Each strButton As String In New String() {"btnCancel", "btnOK"}
-                           Dim arlOrder As New ArrayList(New String() {"Type", "Supplier", "CuThickness"})
-                           Dim frmColumns As New frmColumnSelection
-                           frmColumns.NewArrayList = arlOrder
-                           frmColumns.OriginalArrayList = objLibrary.MakeColumnInternalNameArray(Constants.Files.Foils)
-                           Dim strPressed As String = strButton
+                       Dim arlFoils As ArrayList = CSTFoil.sColumnOrderArray
+                       Dim arlDefault As New ArrayList(arlFoils)
+                       Dim frmMain As frmMaterialsLibrary = ShowMainWindow(New MaterialsLibrary)
+                       Dim strCaption As String = ""
+                       Try
+                           arlFoils.Clear()
+                           arlFoils.AddRange(New String() {"Description", "CuThickness"})
                            AnswerDialogs(Of frmColumnSelection)(Sub(f)
-                                                                    Dim lstChosen As ListBox = Nothing
-                                                                    For Each objControl As Control In FindControl(f, "osSelection").Controls(0).Controls
-                                                                        If TypeOf objControl Is ListBox Then lstChosen = CType(objControl, ListBox)
+                                                                    strCaption = f.Text
+                                                                    Dim ctlLists As Control = FindControl(f, "osSelection").Controls(0)
+                                                                    CType(ctlLists.Controls(0), ListBox).SelectedItem = "Supplier"
+                                                                    For Each btnMove As Button In ctlLists.Controls(1).Controls
+                                                                        If btnMove.Text = ">" Then btnMove.PerformClick()
                                                                     Next
-                                                                    lstChosen.SelectedItem = "Supplier"
-                                                                    For Each btnMove As Button In FindControl(f, "osSelection").Controls(0).Controls(1).Controls
-                                                                        If btnMove.Text = "<" Then btnMove.PerformClick()
-                                                                    Next
-                                                                    CType(FindControl(f, strPressed), Button).PerformClick()
-                                                                End Sub, Sub() frmColumns.ShowDialog())
-                           If strButton = "btnOK" Then
-                               Assert.Equal(New String() {"Type", "CuThickness"}, arlOrder.ToArray(GetType(String)))
-                           Else
-                               Assert.Equal(3, arlOrder.Count)
-                           End If
-                       Next
+                                                                    CType(FindControl(f, "btnOK"), Button).PerformClick()
+                                                                End Sub, Sub() ClickToolBarButton(frmMain, 9))
+                           Assert.Equal("Select Foil Fields", strCaption)
+                           Dim tsFoils As DataGridTableStyle = CType(FindControl(frmMain, "tbpFoils").Controls(0), DataGrid).TableStyles("Foils")
+                           Assert.Equal(3, tsFoils.GridColumnStyles.Count)
+                           Assert.Equal("Supplier", tsFoils.GridColumnStyles(2).MappingName)
+                       Finally
+                           arlFoils.Clear()
+                           arlFoils.AddRange(arlDefault)
+                           frmMain.Close()
+                       End Try
                    End Sub)
     End Sub
 

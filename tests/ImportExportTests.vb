@@ -1,5 +1,3 @@
-Imports Miscellaneous
-
 Public Class ImportExportTests
 
     Private Const Common As String = "<Supplier>Acme</Supplier><SupplierDescription>Acme stock</SupplierDescription><Description>Row one</Description><StockNumber>S-1</StockNumber><Type>Std</Type><Cost>2.5</Cost><Tolerance>7</Tolerance><LeadTime>3</LeadTime><Note1>n1</Note1><Note2>n2</Note2><Note3>n3</Note3><Note4>n4</Note4><Note5>n5</Note5><Size>A4</Size><ID>1</ID>"
@@ -19,40 +17,51 @@ Public Class ImportExportTests
         Return objLibrary
     End Function
 
-    Private Shared Function Export(ByVal objLibrary As MaterialsLibrary, ByVal filFile As Constants.Files, ByVal strDelimiter As String) As String
+    Private Shared ReadOnly TabPages() As String = {"tbpFoils", "tbpRCC", "tbpPrepregs", "tbpCores", "tbpSoldermasks", "tbpIdents", "tbpPeelables", "tbpCoverlays"}
+
+    ''' <summary>
+    ''' The material type's tab, the Export button, the export dialog answered with the units and
+    ''' delimiter buttons and OK, and a new file.
+    ''' </summary>
+    Private Shared Function Export(ByVal frmMain As Form, ByVal filFile As Constants.Files, ByVal strUnits As String, ByVal strDelimiter As String) As String
         Dim strFile As String = NewFileName(".csv")
-        Dim objExport As New LibraryExport(objLibrary, filFile, strDelimiter)
-        AnswerFileDialogs(New String() {strFile}, Sub() Assert.True(objExport.CreateCSVFile("csv files (*.csv)|*.csv")))
+        CType(FindControl(frmMain, "TabControl1"), TabControl).SelectedTab = CType(FindControl(frmMain, TabPages(filFile)), TabPage)
+        AnswerFileDialogs(New String() {strFile}, Sub() AnswerDialogs(Of frmExportLibrary)(Sub(f)
+                                                                                              CType(FindControl(f, strUnits), RadioButton).Checked = True
+                                                                                              CType(FindControl(f, strDelimiter), RadioButton).Checked = True
+                                                                                              Click(f, "btnOK")
+                                                                                          End Sub, Sub() ClickToolBarButton(frmMain, 7)))
         Return strFile
     End Function
 
-    Private Shared Function Import(ByVal objLibrary As MaterialsLibrary, ByVal filFile As Constants.Files, ByVal strDelimiter As String, _
-                                   ByVal eUnit As Units.eUnits, ByVal strFile As String) As Boolean
-        Dim objImport As New CLibImport
-        Dim blnResult As Boolean
-        objImport.Library = objLibrary
-        objImport.FileType = filFile
-        objImport.Delimiter = strDelimiter
-        AnswerFileDialogs(New String() {strFile}, Sub() blnResult = objImport.OpenCSVFile_WithDialog(Units.UnitDivider(eUnit)))
-        Return blnResult
-    End Function
+    ''' <summary>
+    ''' The Import button, the import dialog answered with the material type, the delimiter button
+    ''' and mils, Apply and the file, then Cancel.
+    ''' </summary>
+    Private Shared Sub Import(ByVal frmMain As Form, ByVal filFile As Constants.Files, ByVal strDelimiter As String, ByVal strFile As String)
+        AnswerFileDialogs(New String() {strFile}, Sub() AnswerDialogs(Of frmImport)(Sub(f)
+                                                                                       CType(FindControl(f, "lstFileType"), ListBox).SelectedIndex = filFile
+                                                                                       CType(FindControl(f, strDelimiter), RadioButton).Checked = True
+                                                                                       CType(FindControl(f, "rbMils"), RadioButton).Checked = True
+                                                                                       Click(f, "btnApply")
+                                                                                       CType(FindControl(f, "btnCancel"), Button).PerformClick()
+                                                                                   End Sub, Sub() ClickToolBarButton(frmMain, 6)))
+    End Sub
 
     ''' <summary>
-    ''' Each material type exported in mils and imported again from mils gives back its rows;
-    ''' thicknesses come back within the mask's rounding.
+    ''' Each material type exported in mils from one main window and imported from mils into
+    ''' another gives back its rows; thicknesses come back within the mask's rounding.
     ''' </summary>
     <Fact>
     Public Sub EveryMaterialTypeComesBackFromAnExportInMils()
         OnUiThread(Sub()
                        StartProgram()
-                       Dim objLibrary As MaterialsLibrary = FullLibrary()
-                       Dim objImported As New MaterialsLibrary
-                       MaterialsLibrary.GlobalUnits = Units.eUnits.Mil
+                       Dim frmSource As frmMaterialsLibrary = ShowMainWindow(FullLibrary())
+                       Dim frmTarget As frmMaterialsLibrary = ShowMainWindow(New MaterialsLibrary)
                        For filFile As Constants.Files = Constants.Files.Foils To Constants.Files.Coverlays
-                           Dim strFile As String = Export(objLibrary, filFile, ",")
-                           Assert.True(Import(objImported, filFile, ",", Units.eUnits.Mil, strFile))
-                           Dim tblSource As DataTable = objLibrary.Tables(filFile)
-                           Dim tblBack As DataTable = objImported.Tables(filFile)
+                           Import(frmTarget, filFile, "cbxComma", Export(frmSource, filFile, "rbMils", "rbComma"))
+                           Dim tblSource As DataTable = frmSource.MaterialsLibrary.Tables(filFile)
+                           Dim tblBack As DataTable = frmTarget.MaterialsLibrary.Tables(filFile)
                            Assert.Equal(1, tblBack.Rows.Count)
                            For Each colSource As DataColumn In tblSource.Columns
                                Select Case colSource.ColumnName
@@ -68,20 +77,23 @@ Public Class ImportExportTests
                                End Select
                            Next
                        Next
+                       frmSource.Close()
+                       frmTarget.Close()
                    End Sub)
     End Sub
 
     ''' <summary>
-    ''' The copper thickness of foils and RCCs reaches the exported text in the chosen units.
+    ''' The copper thickness of foils reaches the exported text in the chosen units.
     ''' </summary>
     <Fact>
     Public Sub FoilCopperIsWrittenInTheChosenUnits()
         OnUiThread(Sub()
                        StartProgram()
-                       MaterialsLibrary.GlobalUnits = Units.eUnits.Millimetre
-                       Dim strLines() As String = File.ReadAllLines(Export(FullLibrary(), Constants.Files.Foils, ";"))
-                       Assert.Equal("*Foil;", strLines(0))
-                       Assert.Equal("Std;Acme;Acme stock;Row one;S-1;0.036;7;2.5;3;n1;n2;n3;n4;n5;A4", strLines(2))
+                       Dim frmMain As frmMaterialsLibrary = ShowMainWindow(FullLibrary())
+                       Dim strLines() As String = File.ReadAllLines(Export(frmMain, Constants.Files.Foils, "rbMillimetres", "rbTab"))
+                       Assert.Equal("*Foil" & vbTab, strLines(0))
+                       Assert.Equal(String.Join(vbTab, "Std", "Acme", "Acme stock", "Row one", "S-1", "0.036", "7", "2.5", "3", "n1", "n2", "n3", "n4", "n5", "A4"), strLines(2))
+                       frmMain.Close()
                    End Sub)
     End Sub
 
@@ -89,14 +101,13 @@ Public Class ImportExportTests
     Public Sub AFileForAnotherMaterialTypeIsRefused()
         OnUiThread(Sub()
                        StartProgram()
-                       Dim objLibrary As New MaterialsLibrary
+                       Dim frmMain As frmMaterialsLibrary = ShowMainWindow(New MaterialsLibrary)
                        Dim strFile As String = WriteFile("*Cores," & vbCrLf & "Std,Acme,d,d,S,1,1,4,4,4" & vbCrLf, ".csv")
-                       Dim blnResult As Boolean = True
-                       Dim arlMessages As ArrayList = AnswerMessageBoxes("OK", Sub() blnResult = Import(objLibrary, Constants.Files.Foils, ",", Units.eUnits.Mil, strFile))
-                       Assert.False(blnResult)
-                       Assert.Equal(1, arlMessages.Count)
+                       Dim arlMessages As ArrayList = AnswerMessageBoxes("OK", Sub() Import(frmMain, Constants.Files.Foils, "cbxComma", strFile))
+                       Assert.Equal(2, arlMessages.Count)
                        Assert.Contains("FOIL", arlMessages(0).ToString)
-                       Assert.Equal(0, objLibrary.Foils.Count)
+                       Assert.Equal(0, frmMain.MaterialsLibrary.Foils.Count)
+                       frmMain.Close()
                    End Sub)
     End Sub
 
@@ -108,11 +119,12 @@ Public Class ImportExportTests
     Public Sub ShortLinesTakeTheDefaultsOfTheExtraFields()
         OnUiThread(Sub()
                        StartProgram()
-                       Dim objLibrary As New MaterialsLibrary
+                       Dim frmMain As frmMaterialsLibrary = ShowMainWindow(New MaterialsLibrary)
                        Dim strFile As String = WriteFile("*Ident" & vbTab & vbCrLf & "*Type" & vbTab & "Supplier" & vbCrLf & _
                            "Std" & vbTab & "Acme" & vbTab & "d" & vbTab & "White ink" & vbTab & "I-1" & vbTab & "0.6" & vbTab & "White" & vbCrLf & _
                            "Std" & vbTab & "Acme" & vbTab & "d" & vbTab & "Red ink" & vbTab & "I-2" & vbTab & "1" & vbTab & "Red" & vbTab & "x" & vbTab & "4" & vbCrLf, ".txt")
-                       Assert.True(Import(objLibrary, Constants.Files.IdentInks, vbTab, Units.eUnits.Mil, strFile))
+                       Import(frmMain, Constants.Files.IdentInks, "cbxTab", strFile)
+                       Dim objLibrary As MaterialsLibrary = frmMain.MaterialsLibrary
                        Assert.Equal(2, objLibrary.Idents.Count)
                        Dim rowFirst As Dataset1.IdentsRow = objLibrary.Idents(0)
                        Assert.Equal(15.24, rowFirst.InkThickness, 6)
@@ -125,6 +137,7 @@ Public Class ImportExportTests
                        Assert.Equal(0.0, objLibrary.Idents(1).Tolerance)
                        Assert.Equal(4.0, objLibrary.Idents(1).Cost)
                        Assert.Equal("2", objLibrary.Idents(1).ID)
+                       frmMain.Close()
                    End Sub)
     End Sub
 
