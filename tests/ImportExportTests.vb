@@ -162,7 +162,7 @@ Public Class ImportExportTests
                        frmMain.MaterialsLibrary.Foils(0).Note1 = "a,b"
                        Dim arlMessages As ArrayList = Nothing
                        AnswerDialogs(Of frmExportLibrary)(Sub(f)
-                                                              If f.Delimiter = "," AndAlso f.LibraryUnits = Units.eUnits.Micron Then
+                                                              If f.Delimiter = "," AndAlso f.LibraryUnits = Miscellaneous.Units.eUnits.Micron Then
                                                                   CType(FindControl(f, "rbMils"), RadioButton).Checked = True
                                                                   Click(f, "btnOK")
                                                               Else
@@ -170,7 +170,7 @@ Public Class ImportExportTests
                                                               End If
                                                           End Sub, Sub() arlMessages = AnswerMessageBoxes("OK", Sub() ClickToolBarButton(frmMain, 7)))
                        Assert.Equal(1, arlMessages.Count)
-                       Assert.Equal(Units.eUnits.Micron, MaterialsLibrary.GlobalUnits)
+                       Assert.Equal(Miscellaneous.Units.eUnits.Micron, MaterialsLibrary.GlobalUnits)
                        frmMain.Close()
                    End Sub)
     End Sub
