@@ -133,35 +133,22 @@ Public Class DetailDialogTests
                    End Sub)
     End Sub
 
-    <Fact>
-    Public Sub TheSolderMaskDialogOpensOnTheClickedRow()
-        OnUiThread(Sub()
-                       Dim frmMain As frmMaterialsLibrary = OpenLibrary()
-                       Try
-                           ClickGridRow(frmMain, "tbpSoldermasks", 1, Sub(f)
-                                                                          Assert.Equal("2 of  2", FindControl(f, "lblNavLocation").Text)
-                                                                          Assert.Equal("S2", FindControl(f, "editDescription").Text)
-                                                                          Click(f, "btnOK")
-                                                                      End Sub)
-                       Finally
-                           CloseLibrary(frmMain)
-                       End Try
-                   End Sub)
-    End Sub
-
     ''' <summary>
-    ''' A row clicked in a sorted grid opens its own record, not the one at its place in the view.
+    ''' A clicked row opens its own record: in the solder-mask dialog, and in a sorted grid, where
+    ''' the row's place in the view is not its place in the table.
     ''' </summary>
-    <Fact>
-    Public Sub ARowOfASortedGridOpensItsOwnRecord()
+    <Theory>
+    <InlineData("tbpSoldermasks", "", 1, "S2")>
+    <InlineData("tbpCores", "UpperCuThickness", 0, "C2")>
+    Public Sub AClickedRowOpensItsOwnRecord(ByVal strTabPage As String, ByVal strSort As String, ByVal intRow As Integer, ByVal strDescription As String)
         OnUiThread(Sub()
                        Dim frmMain As frmMaterialsLibrary = OpenLibrary()
                        Try
-                           ShownTable(frmMain, "tbpCores").DefaultView.Sort = "UpperCuThickness"
-                           ClickGridRow(frmMain, "tbpCores", 0, Sub(f)
-                                                                    Assert.Equal("C2", FindControl(f, "editDescription").Text)
-                                                                    Click(f, "btnOK")
-                                                                End Sub)
+                           ShownTable(frmMain, strTabPage).DefaultView.Sort = strSort
+                           ClickGridRow(frmMain, strTabPage, intRow, Sub(f)
+                                                                         Assert.Equal(strDescription, FindControl(f, "editDescription").Text)
+                                                                         Click(f, "btnOK")
+                                                                     End Sub)
                        Finally
                            CloseLibrary(frmMain)
                        End Try

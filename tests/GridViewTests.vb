@@ -206,6 +206,7 @@ Public Class GridViewTests
                            Next
                            frmMain.Close()
                        Finally
+                           arlIdents.Clear()
                            arlIdents.AddRange(arlDefault)
                        End Try
                    End Sub)
