@@ -123,10 +123,9 @@ Public Class CLibImport
                 End If
                 mvarstrFileLine = objTextStream.ReadLine
                 intLineCount = intLineCount + 1
-                ' A blank line ends the import, and later lines are not read. It also clears
-                ' FileName, so the next dialog opens with no file name.
-                If mvarstrFileLine = "" Then mvarstrFileName = Nothing
-            Loop Until mvarstrFileLine Is Nothing Or mvarstrFileName = ""
+                ' A blank line ends the section, as the export writes it, and later lines are
+                ' not read.
+            Loop Until mvarstrFileLine Is Nothing Or mvarstrFileLine = ""
 
             ' Identifiers are assigned to every table from Foils through enum value 7, not only
             ' the table just filled. This runs only if every line was read.
