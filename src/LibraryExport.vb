@@ -42,7 +42,7 @@ Public Class LibraryExport
     ''' </summary>
     Public Function CreateCSVFile(ByVal FilterString As String) As Boolean
         Dim SaveDialog As New SaveFileDialog
-        Dim OutputStream As System.IO.FileStream
+        Dim OutputStream As System.IO.FileStream = Nothing
 
         SaveDialog.Filter = FilterString
         SaveDialog.FilterIndex = 0
@@ -69,6 +69,12 @@ Public Class LibraryExport
         Catch AnError As Exception
             ' Any failure while opening or writing is reported to the user here and not rethrown.
             ' Callers only see False.
+            If Not OutputStream Is Nothing Then
+                Try
+                    OutputStream.Close()
+                Catch
+                End Try
+            End If
             MsgBox(AnError.Message, MsgBoxStyle.Exclamation, "Speedstack")
             Return False
         End Try
