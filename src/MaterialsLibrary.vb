@@ -550,6 +550,7 @@ Public Class MaterialsLibrary
 			RemoveNullsFromRCCs()
 		Catch ex As Exception
 			MsgBox(ex.ToString())
+			Return False
 		End Try
 
 		If CheckVersion Then
@@ -581,12 +582,17 @@ Public Class MaterialsLibrary
 					' The tables are cleared before the converted file is read, because ReadXml
 					' would otherwise add its rows to the unconverted ones.
 					Clear()
-					ReadXml(strFileName)
+					If Not LoadLibrary(strFileName, False) Then Return False
+					For FileIndex As Constants.Files = Constants.Files.Foils To CType(7, Constants.Files)
+						AddIDValues(Tables(FileIndex))
+					Next
 				Catch ex As Exception
 					MsgBox(ex.Message, MsgBoxStyle.Critical, "JalsaTix")
+					Return False
 				End Try
 			End If
 		End If
+		Return True
 	End Function
 #End Region
 
@@ -1165,8 +1171,8 @@ Public Class MaterialsLibrary
 
 	Public Sub New()
 		MyBase.New()
-		' The handler is attached to a shared event and not removed in this class, so each
-		' instance stays subscribed for as long as the event exists.
+		' The handler is attached to a shared event and removed in Dispose, so each
+		' instance stays subscribed until it is disposed.
 		AddHandler EventUnitsChanged, AddressOf EventUnitsChangedHandler
 		' This sets the divider and mask from the current global units so the Unit* properties
 		' work before any units change.
@@ -1185,6 +1191,13 @@ Public Class MaterialsLibrary
 	Private Sub EventUnitsChangedHandler(ByVal NewUnits As Units.eUnits, ByVal NewDivider As Double)
 		mdblUnitsDivider = NewDivider
 		mstrMask = UnitMask(NewUnits)
+	End Sub
+
+	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+		If disposing Then
+			RemoveHandler EventUnitsChanged, AddressOf EventUnitsChangedHandler
+		End If
+		MyBase.Dispose(disposing)
 	End Sub
 
 #End Region
