@@ -356,8 +356,9 @@ Public Class frmAddSwapBrowseGeneric
             Exit Sub
          End If
       Catch ex As Exception
-         ' Any exception from a button action ends up here, and the dialog stays open.
-         MsgBox("Ouch")
+         ' Any exception from a button action ends up here; its message is shown and the dialog
+         ' stays open.
+         MsgBox(ex.Message, MsgBoxStyle.Critical)
       End Try
 
    End Sub
