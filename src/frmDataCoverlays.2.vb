@@ -1253,7 +1253,6 @@ Partial Public Class frmDataCoverlays
         Me.Controls.Add(Me.btnNavNext)
         Me.Controls.Add(Me.btnLast)
         Me.Controls.Add(Me.btnAdd)
-        Me.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.objDataset1, "Coverlays.Size"))
         Me.Enabled = CType(resources.GetObject("$this.Enabled"), Boolean)
         Me.Font = CType(resources.GetObject("$this.Font"), System.Drawing.Font)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
