@@ -502,6 +502,20 @@ Public Class MaterialsLibrary
 		Next
 	End Sub
 
+	''' <summary>
+	''' The "ID" for a row added to the table: one more than the highest ID it holds, deleted rows
+	''' included, so an ID that is still in use after earlier deletions is not given out again.
+	''' </summary>
+	Friend Shared Function NextIDValue(ByVal FileTable As DataTable) As Integer
+		Dim NextID As Integer = 1
+		For Each FileRow As DataRow In FileTable.Rows
+			Dim RowVersion As DataRowVersion = DataRowVersion.Default
+			If FileRow.RowState = DataRowState.Deleted Then RowVersion = DataRowVersion.Original
+			If IsNumeric(FileRow("ID", RowVersion)) Then NextID = Math.Max(NextID, CInt(FileRow("ID", RowVersion)) + 1)
+		Next
+		Return NextID
+	End Function
+
 	'************************************************************************************
 	' Method name:	LoadLibrary()
 	'

@@ -46,8 +46,8 @@ Partial Public Class frmDataCoverlays
             ' The pending edit was committed just above, so changes to the displayed record are
             ' kept before the new row is built.
             Dim NewRow As Dataset1.CoverlaysRow = objDataset1.Coverlays.NewCoverlaysRow()
-            ' Set ID equal to number of rows in table plus one
-            NewRow.ID = CStr(objDataset1.Tables("Coverlays").Rows.Count + 1)
+            ' Set ID equal to the highest ID in the table plus one
+            NewRow.ID = CStr(MaterialsLibrary.NextIDValue(objDataset1.Tables("Coverlays")))
             ' Assign values to the data fields from this row
             NewRow.BaseThickness = dblBaseThickness
             ' CDbl throws on text that is not numeric. The Catch below then shows the message, and
