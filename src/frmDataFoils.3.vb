@@ -29,8 +29,8 @@ Partial Public Class frmDataFoils
                 Me.BindingContext(objDataset1, "Foils").EndCurrentEdit()
 
                 objNewFoilsRow = objDataset1.Foils.NewFoilsRow
-                ' The new ID is the row count plus one, as text: with 4 rows the new row gets "5".
-                objNewFoilsRow.ID = CStr(Me.objDataset1.Tables("Foils").Rows.Count + 1)
+                ' The new ID is the highest ID plus one, as text: with IDs up to 4 the new row gets "5".
+                objNewFoilsRow.ID = CStr(MaterialsLibrary.NextIDValue(Me.objDataset1.Tables("Foils")))
                 ' A cost that CDbl cannot convert throws here; the Catch shows the message and no
                 ' row is added.
                 objNewFoilsRow.Cost = CDbl(strCost)
