@@ -17,7 +17,7 @@ Partial Public Class frmDataPrePreg
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        If Not EmptyTextBoxes() Then
+        If Not TestBoxes() Then
             Dim dblBaseThickness As Double
             Dim dblFinishedThickness As Double
             Dim strCost As String
@@ -51,14 +51,14 @@ Partial Public Class frmDataPrePreg
             strExcessResin = editExcessResin.Text
             strCost = editCost.Text
 
-            'all these string or numeric values were filled in by the EmptyTextBoxes function
+            'all these string or numeric values were filled in by the TestBoxes function
             Try
                 ' Pending edits on the current row are committed before the new row is added.
                 Me.BindingContext(objDataset1, "PrePreg").EndCurrentEdit()
                 Dim drNewRow As Dataset1.PrePregRow
                 drNewRow = objDataset1.PrePreg.NewPrePregRow
-                ' The ID is the row count plus one, as text. With 3 rows the new row gets "4".
-                drNewRow.ID = CStr(objDataset1.Tables("Prepreg").Rows.Count + 1)
+                ' The ID is one more than the highest ID in the table, as text.
+                drNewRow.ID = CStr(MaterialsLibrary.NextIDValue(objDataset1.Tables("Prepreg")))
                 drNewRow.BaseThickness = dblBaseThickness
                 drNewRow.CAFResistance = CType(strCAFResistance, Double)
                 drNewRow.Cost = CType(strCost, Double)
