@@ -59,8 +59,8 @@ Partial Public Class frmDataRCC
                 ' row copies what the boxes show, so Add duplicates the displayed record.
                 Me.BindingContext(objDataset1, "RCC").EndCurrentEdit()
                 Dim myRow As Dataset1.RCCRow = objDataset1.RCC.NewRCCRow
-                ' ID is the table's row count plus one, as text: 4 rows give "5".
-                myRow.ID = CStr(objDataset1.Tables("RCC").Rows.Count + 1)
+                ' ID is the highest ID plus one, as text: a highest ID of 4 gives "5".
+                myRow.ID = CStr(MaterialsLibrary.NextIDValue(objDataset1.Tables("RCC")))
                 myRow.BaseThickness = lngTempSubstrateBaseThicknessID
                 ' CDbl throws on non-numeric text. The Catch then shows the message, AddRCCRow is
                 ' never reached, and no row is added.
