@@ -87,9 +87,9 @@ Partial Public Class frmDataSolderMasks
                 'populate the solder mask row with all values from text boxes
                 solderRow = objDataset1.SolderMasks.NewSolderMasksRow
 
-                ' The new ID is the row count plus one, as text; with 4 rows in SolderMasks
-                ' the added row gets ID "5".
-                solderRow.ID = CStr((objDataset1.Tables("SolderMasks").Rows.Count) + 1)
+                ' The new ID is the highest existing ID plus one, as text; with IDs 1, 2 and 4
+                ' in SolderMasks the added row gets ID "5".
+                solderRow.ID = CStr(MaterialsLibrary.NextIDValue(objDataset1.Tables("SolderMasks")))
                 solderRow.Supplier = solmaskBrand
                 solderRow.SupplierDescription = solmaskSupplierDescription
                 solderRow.Description = solmaskDescription
