@@ -177,8 +177,8 @@ Public Class frmFilterString
                 mLocalRow("Criteria") = cmbCriteria.Text
                 mInternalRow("Criteria") = cmbCriteria.Text
             Else
-                mLocalRow("Criteria") = "'" & cmbCriteria.Text & "'"
-                mInternalRow("Criteria") = "'" & cmbCriteria.Text & "'"
+                mLocalRow("Criteria") = "'" & cmbCriteria.Text.Replace("'", "''") & "'"
+                mInternalRow("Criteria") = "'" & cmbCriteria.Text.Replace("'", "''") & "'"
             End If
 
         End If
@@ -220,7 +220,7 @@ Public Class frmFilterString
             mInternalRow = mstructResults.thisDataSet.Tables(1).NewRow
             mstructResults.thisDataSet.Tables(1).Rows.Add(mInternalRow)
 
-        ElseIf DataGrid1.CurrentRowIndex = mstructResults.thisDataSet.Tables(0).Rows.Count - 1 Then
+        ElseIf DataGrid1.CurrentRowIndex = mstructResults.thisDataSet.Tables(0).Rows.Count - 1 OrElse mLocalRow.RowState = DataRowState.Detached Then
 
             mLocalRow = mstructResults.thisDataSet.Tables(0).Rows(DataGrid1.CurrentRowIndex)
             mInternalRow = mstructResults.thisDataSet.Tables(1).Rows(DataGrid1.CurrentRowIndex)
@@ -357,8 +357,10 @@ Public Class frmFilterString
             i = DataGrid1.CurrentRowIndex
 
             ' A click on a row header or a cell makes that row pair the one the combos edit.
-            mLocalRow = mstructResults.thisDataSet.Tables(0).Rows(i)
-            mInternalRow = mstructResults.thisDataSet.Tables(1).Rows(i)
+            If i < mstructResults.thisDataSet.Tables(0).Rows.Count Then
+                mLocalRow = mstructResults.thisDataSet.Tables(0).Rows(i)
+                mInternalRow = mstructResults.thisDataSet.Tables(1).Rows(i)
+            End If
 
         End If
 
