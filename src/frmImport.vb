@@ -127,6 +127,10 @@ Partial Public Class frmImport
       mvarstrDelimiter = txtOther.Text
       mvarblnReady = True
     End If
+    If Not mvarblnReady Then
+      System.Windows.Forms.Cursor.Current = Cursors.Default
+      Exit Sub
+    End If
 
     ' rmMessageBoxText is shared and set only by SetResourceManagers, so that must run before a
     ' failed import shows its message.
