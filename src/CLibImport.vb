@@ -117,7 +117,7 @@ Public Class CLibImport
                     ' The row is added only after ArrayToRow returns, with the next ID, since the
                     ' ID may not be null. Rows from earlier lines stay in the table when a later
                     ' line fails.
-                    mvarDataRow("ID") = mvarlibLibrary.Tables(mvarFileType).Rows.Count + 1
+                    mvarDataRow("ID") = MaterialsLibrary.NextIDValue(mvarlibLibrary.Tables(mvarFileType))
                     mvarlibLibrary.Tables(mvarFileType).Rows.Add(mvarDataRow)
 
                 End If

@@ -44,8 +44,8 @@ Partial Public Class frmDataCores
                 Me.BindingContext(objDataset1, "Cores").EndCurrentEdit()
                 Dim objNewRow As Dataset1.CoresRow
                 objNewRow = objDataset1.Cores.NewCoresRow
-                ' The ID is the row count plus one, e.g. 5 rows gives "6".
-                objNewRow.ID = CStr(objDataset1.Tables("Cores").Rows.Count + 1)
+                ' The ID is the highest ID plus one, e.g. IDs up to 5 give "6".
+                objNewRow.ID = CStr(MaterialsLibrary.NextIDValue(objDataset1.Tables("Cores")))
                 objNewRow.BaseThickness = dblBaseThickness
                 ' Text that cannot convert throws; the message box below reports it and no row
                 ' is added.

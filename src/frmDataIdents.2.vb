@@ -52,7 +52,7 @@ Partial Public Class frmDataIdents
                 rowNew = Me.objDataset1.Idents.NewIdentsRow()
 
                 ' assign values to row
-                rowNew.ID = CStr(Me.objDataset1.Tables("Idents").Rows.Count + 1)
+                rowNew.ID = CStr(MaterialsLibrary.NextIDValue(Me.objDataset1.Tables("Idents")))
                 rowNew.InkThickness = dblInkThickness
                 rowNew.Cost = CDbl(strCost)
                 rowNew.Description = StrDescription

@@ -199,9 +199,9 @@ Partial Public Class frmDataPeelables
 
             Me.BindingContext(objDataset1, "Peelables").EndCurrentEdit()
             Dim newRecord As Dataset1.PeelablesRow = objDataset1.Peelables.NewPeelablesRow()
-            ' The ID is one past the current row count. For example, with 4 rows the new row gets
+            ' The ID is one past the highest ID. For example, with IDs up to 4 the new row gets
             ' ID 5.
-            newRecord.ID = objDataset1.Tables("Peelables").Rows.Count + 1
+            newRecord.ID = MaterialsLibrary.NextIDValue(objDataset1.Tables("Peelables"))
             newRecord.Cost = strCost
             newRecord.Description = strDescription
             newRecord.StockNumber = strStockNumber
