@@ -22,7 +22,7 @@ Partial Public Class frmDataCores
         End If
     End Sub
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        If Not EmptyTextBoxes() = True Then
+        If Not TestBoxes() = True Then
             Dim strSupplier As String = editSupplier.Text
             Dim strSupplierDescription As String = editSupplierDescription.Text
             Dim strDescription As String = editDescription.Text

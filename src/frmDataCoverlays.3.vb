@@ -29,7 +29,7 @@ Partial Public Class frmDataCoverlays
     End Sub
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' First test to make sure there are no improper entries
-        If EmptyTextBoxes() Then Exit Sub
+        If TestBoxes() Then Exit Sub
         ' Extract data from changed field
         Dim strSupplier As String = editSupplier.Text
         Dim strSupplierDescription As String = editSupplierDescription.Text
@@ -241,7 +241,7 @@ Partial Public Class frmDataCoverlays
     ' Come here if something changed. Most common situation is simple navigation
     Private Function EmptyTextBoxes() As Boolean
         ' Position is -1 only when the list has no records, and the function then returns False,
-        ' so navigation, Add and OK go ahead without running TestBoxes.
+        ' so navigation and OK go ahead without running TestBoxes.
         If Not Me.BindingContext(objDataset1, "Coverlays").Position > -1 Then Exit Function
         ' Proceed if at least one record exists
         If TestBoxes() Then Return True

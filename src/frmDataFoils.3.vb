@@ -10,7 +10,7 @@ Partial Public Class frmDataFoils
         End If
     End Sub
     Private Sub btnAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        If Not EmptyTextBoxes() Then
+        If Not TestBoxes() Then
             Try
                 Dim objNewFoilsRow As Dataset1.FoilsRow
                 Dim dblCuThickness As Double

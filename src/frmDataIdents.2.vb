@@ -27,7 +27,7 @@ Partial Public Class frmDataIdents
 
 
         ' check text boxes are not blank (position > -1)
-        If Not EmptyTextBoxes() Then
+        If Not TestBoxes() Then
 
             ' save text box values to variables before adding 
             Dim editSupplierText As String = editSupplier.Text

@@ -180,7 +180,7 @@ Partial Public Class frmDataPeelables
 
         ' Empty fields have been filled with defaults by this point, so the new row copies the
         ' current record's values, defaults included.
-        If EmptyTextBoxes() Then
+        If TestBoxes() Then
             Return
         End If
         ' Retrieves all of the strings from the Data Form 

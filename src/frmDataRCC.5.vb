@@ -35,7 +35,7 @@ Partial Public Class frmDataRCC
         Dim strTempCost As String
 
         ' Validation may rewrite blank boxes to " " or "0" before the values below are read.
-        If Not EmptyTextBoxes() Then
+        If Not TestBoxes() Then
 
             Dim strTempSupplierName As String = editSupplier.Text
             Dim strTempSupplierDescription As String = editSupplierDescription.Text

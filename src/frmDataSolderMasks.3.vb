@@ -45,7 +45,7 @@ Partial Public Class frmDataSolderMasks
         'then end the current edit, add a new row from the textboxes and set the current
         'solder mask to the last one (the one that was just added)
 
-        If EmptyTextBoxes() = False Then
+        If TestBoxes() = False Then
 
             'Intililize Variables
             'Paramaters grabbed
