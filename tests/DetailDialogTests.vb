@@ -74,7 +74,7 @@ Public Class DetailDialogTests
 
     ''' <summary>
     ''' Navigation, Add with a blank cost, and Delete of a saved core in the core dialog; after OK
-    ''' the grid shows the rows that are left.
+    ''' the grid shows the rows that are left, and a core added later takes an ID still free.
     ''' </summary>
     <Fact>
     Public Sub CoresAreAddedAndDeletedInTheirDialog()
@@ -100,6 +100,15 @@ Public Class DetailDialogTests
                            Assert.Equal("C1", tblShown.Rows(1)("Description"))
                            Assert.Equal(0.0, CDbl(tblShown.Rows(1)("Cost")))
                            Assert.Equal(4.0, CDbl(tblShown.Rows(1)("BaseThickness")))
+                           ClickGridRow(frmMain, "tbpCores", 0, Sub(f)
+                                                                    Click(f, "btnAdd")
+                                                                    Click(f, "btnOK")
+                                                                End Sub)
+                           Dim arlIDs As New ArrayList
+                           For Each rowCore As DataRow In frmMain.MaterialsLibrary.Cores.Rows
+                               arlIDs.Add(rowCore("ID"))
+                           Next
+                           Assert.Equal(New Object() {"2", "3", "4"}, arlIDs.ToArray())
                        Finally
                            CloseLibrary(frmMain)
                        End Try

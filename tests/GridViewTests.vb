@@ -68,7 +68,8 @@ Public Class GridViewTests
 
     ''' <summary>
     ''' The set-filter job from the main window: the filter dialog is answered field by field and
-    ''' the grid shows the matching rows; clearing the filter shows all rows again.
+    ''' the grid shows the matching rows; clearing the filter shows all rows again. A click on the
+    ''' dialog's empty last row and a criterion with an apostrophe are taken too.
     ''' </summary>
     <Fact>
     Public Sub SettingAFilterShowsOnlyTheMatchingRowsUntilItIsCleared()
@@ -84,6 +85,12 @@ Public Class GridViewTests
                        Assert.Equal("One", dvShown(0)("Description"))
                        ClickToolBarButton(frmMain, 14)
                        Assert.Equal(2, CType(dgFoils.DataSource, DataTable).Rows.Count)
+                       AnswerDialogs(Of frmFilterString)(Sub(f)
+                                                             ClickCell(CType(FindControl(f, "DataGrid1"), DataGrid), 1)
+                                                             CType(FindControl(f, "btnCancel"), Button).PerformClick()
+                                                         End Sub, Sub() ClickToolBarButton(frmMain, 13))
+                       AnswerFilter(frmMain, 0, "<>", "O'Neil")
+                       Assert.Equal(2, CType(dgFoils.DataSource, DataView).Count)
                        frmMain.Close()
                    End Sub)
     End Sub

@@ -77,11 +77,17 @@ Public Module TestSupport
         CType(FindControl(frmMain, "TabControl1"), TabControl).SelectedTab = CType(FindControl(frmMain, strTabPage), TabPage)
         Application.DoEvents()
         Dim dgGrid As DataGrid = CType(FindControl(frmMain, strTabPage).Controls(0), DataGrid)
+        AnswerForms(Function(f) f.GetType.Name.StartsWith("frmData"), objAnswer, Sub() ClickCell(dgGrid, intRow))
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the first cell of row intRow of the grid, as a user would.
+    ''' </summary>
+    Public Sub ClickCell(ByVal dgGrid As DataGrid, ByVal intRow As Integer)
         dgGrid.CurrentRowIndex = intRow
         Dim rctCell As Rectangle = dgGrid.GetCellBounds(intRow, 0)
         Dim objClick As New MouseEventArgs(MouseButtons.Left, 1, rctCell.X + 2, rctCell.Y + 2, 0)
-        AnswerForms(Function(f) f.GetType.Name.StartsWith("frmData"), objAnswer, _
-                    Sub() GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgGrid, New Object() {objClick}))
+        GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgGrid, New Object() {objClick})
     End Sub
 
     ''' <summary>
