@@ -2,7 +2,7 @@ Imports Microsoft.VisualBasic.FileIO
 Imports JalsaTix.Form_Essentials
 Imports System.Drawing.Printing
 
-Imports QualeRia
+Imports PolarDerivedMaterials
 Imports Miscellaneous
 
 ''' <summary>

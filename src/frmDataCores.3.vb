@@ -1,6 +1,6 @@
 Imports System
 Imports System.ComponentModel
-Imports ValvaNor
+Imports PolarFormControl
 Imports Miscellaneous
 Imports TelreRex
 Imports System.Data

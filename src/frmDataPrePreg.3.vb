@@ -1,5 +1,5 @@
 Imports System.Data.OleDb
-Imports QualeRia
+Imports PolarDerivedMaterials
 
 Partial Public Class frmDataPrePreg
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,4 @@
-Imports ValvaNor
+Imports PolarFormControl
 
 Partial Public Class frmDataSolderMasks
     Inherits System.Windows.Forms.Form
