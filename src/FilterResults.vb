@@ -21,27 +21,27 @@ Public Class FilterResults
                      Private Shared rmMessageText As ResourceManager
 
     Sub New()
-        Dim MaterialRecords As DataTable
-        Dim GeoRecords As DataTable
-        GeoRecords = New DataTable
-        MaterialRecords = New DataTable
-        GeoRecords.TableName = "Local"
-        GeoRecords.Columns.Add("Field")
-        GeoRecords.Columns.Add("Operand")
-        GeoRecords.Columns.Add("Criteria")
-        GeoRecords.Columns.Add("Logic")
+        Dim InternalRecords As DataTable
+        Dim LocalRecords As DataTable
+        LocalRecords = New DataTable
+        InternalRecords = New DataTable
+        LocalRecords.TableName = "Local"
+        LocalRecords.Columns.Add("Field")
+        LocalRecords.Columns.Add("Operand")
+        LocalRecords.Columns.Add("Criteria")
+        LocalRecords.Columns.Add("Logic")
 
         ' Adding order fixes Local at index 0 and Internal at index 1, which MakeStrings and Clear
         ' rely on.
-        thisDataSet.Tables.Add(GeoRecords)
+        thisDataSet.Tables.Add(LocalRecords)
 
-        MaterialRecords.TableName = "Internal"
-        MaterialRecords.Columns.Add("Field")
-        MaterialRecords.Columns.Add("Operand")
-        MaterialRecords.Columns.Add("Criteria")
-        MaterialRecords.Columns.Add("Logic")
+        InternalRecords.TableName = "Internal"
+        InternalRecords.Columns.Add("Field")
+        InternalRecords.Columns.Add("Operand")
+        InternalRecords.Columns.Add("Criteria")
+        InternalRecords.Columns.Add("Logic")
 
-        thisDataSet.Tables.Add(MaterialRecords)
+        thisDataSet.Tables.Add(InternalRecords)
         strResults(0) = ""
         strResults(1) = ""
 
@@ -50,8 +50,8 @@ Public Class FilterResults
     End Sub
 
     Sub Clear()
-        thisDataSet.Tables(0).Clear()
-        thisDataSet.Tables(1).Clear()
+        thisDataSet.Tables(Constants.TABLES.Local).Clear()
+        thisDataSet.Tables(Constants.TABLES.Internal).Clear()
         MakeStrings()
     End Sub
 

@@ -669,40 +669,39 @@ Public Class frmAddSwapBrowseGeneric
       ' MaterialName. Otherwise a message is shown and nothing changes.
       If _CStackUp.StackUpCollection(_CStackUp.SelectedMaterialIndex).ClassName = mvarstrCurrentMaterial Then
          '   'pops the material
-         Dim PopeeMaterial As CSTMaterial  'holds the material we wish to replace
-         Dim TopeeMaterial As CSTMaterial 'new Material
+         Dim OldMaterial As CSTMaterial  'holds the material we wish to replace
+         Dim NewMaterial As CSTMaterial 'new Material
          Dim blnIsSymmetric As Boolean
          Dim ID As Integer
          Dim r As DataRow
          Dim Counter As Integer
 
-         PopeeMaterial = _CStackUp.StackUpCollection(_CStackUp.SelectedMaterialIndex)
-         Dim ss As String = mvarstrCurrentMaterial
+         OldMaterial = _CStackUp.StackUpCollection(_CStackUp.SelectedMaterialIndex)
 
-         Select Case ss
+         Select Case mvarstrCurrentMaterial
             Case "CSTCore"
-               TopeeMaterial = New CSTCore()
+               NewMaterial = New CSTCore()
 
             Case "CSTCoverlay"
-               TopeeMaterial = New CSTCoverlay()
+               NewMaterial = New CSTCoverlay()
 
             Case "CSTFoil"
-               TopeeMaterial = New CSTFoil()
+               NewMaterial = New CSTFoil()
 
             Case "CSTIdent"
-               TopeeMaterial = New CSTIdent()
+               NewMaterial = New CSTIdent()
 
             Case "CSTPeelable"
-               TopeeMaterial = New CSTPeelable()
+               NewMaterial = New CSTPeelable()
 
             Case "CSTPrePreg"
-               TopeeMaterial = New CSTPrepreg()
+               NewMaterial = New CSTPrepreg()
 
             Case "CSTRCC"
-               TopeeMaterial = New CSTRCC()
+               NewMaterial = New CSTRCC()
 
             Case "CSTSolderMask"
-               TopeeMaterial = New CSTSolderMask()
+               NewMaterial = New CSTSolderMask()
 
          End Select
 
@@ -715,12 +714,12 @@ Public Class frmAddSwapBrowseGeneric
 
 
          r = _CMaterialsLibrary.Tables(mvarCMaterialsFile).Rows(ID - 1)
-         TopeeMaterial.RowToObject(r)
+         NewMaterial.RowToObject(r)
 
          ' Only cores need their coppers arranged; RCCs and foils go straight to the copper copy.
-         Select Case TopeeMaterial.ClassName
+         Select Case NewMaterial.ClassName
             Case "CSTCore"
-               If SortCoreCoppers(TopeeMaterial) = False Then
+               If SortCoreCoppers(NewMaterial) = False Then
                   Exit Sub
                End If
             Case "CSTRCC"
@@ -729,7 +728,7 @@ Public Class frmAddSwapBrowseGeneric
 
          End Select
 
-         For Copper = 0 To TopeeMaterial.NumberOfCoppers - 1
+         For Copper = 0 To NewMaterial.NumberOfCoppers - 1
 
 
             ' Copper settings are read from the stack-up slot before that slot is overwritten
@@ -737,15 +736,15 @@ Public Class frmAddSwapBrowseGeneric
             ' old material must also exist on the new one.
             If Not _CStackUp.StackUpCollection(_CStackUp.SelectedMaterialIndex).Copper(CType(Copper, CSTMaterial.CopperLayers)) Is Nothing Then
 
-               TopeeMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).LayerType = PopeeMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).LayerType
-               TopeeMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).CopperCoverage = PopeeMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).CopperCoverage
-               TopeeMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).DataFileNames = PopeeMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).DataFileNames
-               TopeeMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).TrackMirrored = PopeeMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).TrackMirrored
+               NewMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).LayerType = OldMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).LayerType
+               NewMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).CopperCoverage = OldMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).CopperCoverage
+               NewMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).DataFileNames = OldMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).DataFileNames
+               NewMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).TrackMirrored = OldMaterial.Copper(CType(Copper, CSTMaterial.CopperLayers)).TrackMirrored
             End If
          Next
 
 
-         _CStackUp.StackUpCollection(_CStackUp.SelectedMaterialIndex) = TopeeMaterial
+         _CStackUp.StackUpCollection(_CStackUp.SelectedMaterialIndex) = NewMaterial
 
          ' Begin fix issue #14817. Legacy outer cores that
          ' had been saved should have had their soldermask
@@ -753,9 +752,9 @@ Public Class frmAddSwapBrowseGeneric
          ' got put into the stack-up. Soldermask layers need
          ' to be removed at this point as this was the code
          ' which puts material into the stack-up.
-         For Counter = 0 To TopeeMaterial.NumberOfDielectrics - 1
+         For Counter = 0 To NewMaterial.NumberOfDielectrics - 1
 
-            TopeeMaterial.Dielectric(Counter).ResetIsolationDepth()
+            NewMaterial.Dielectric(Counter).ResetIsolationDepth()
 
          Next
          ' End of fix issue #14817.
@@ -764,7 +763,7 @@ Public Class frmAddSwapBrowseGeneric
          If blnIsSymmetric Then
             ' The mirrored counterpart is replaced only after the selected slot holds the new
             ' material.
-            _CStackUp.SwapMirrorMaterial(TopeeMaterial)
+            _CStackUp.SwapMirrorMaterial(NewMaterial)
          End If
 
 

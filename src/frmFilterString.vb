@@ -153,7 +153,6 @@ Public Class frmFilterString
     Private Sub cmbCriteria_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbCriteria.TextChanged
 
         Dim i As Integer
-        Dim z As String
         Dim blnNumber As Boolean
 
         If mblnLoadComplete = True Then
@@ -166,7 +165,6 @@ Public Class frmFilterString
             ' because the point and the sign are not digits. Empty text skips the loop and is
             ' stored bare as an empty string.
             For i = 0 To cmbCriteria.Text.Length - 1
-                z = cmbCriteria.Text.Chars(i)
                 If Char.IsNumber(cmbCriteria.Text, i) = False Then
                     blnNumber = False
                     Exit For
@@ -191,10 +189,10 @@ Public Class frmFilterString
         mstructResults.Clear()
 
         ' Clear is followed by one blank pair so the handlers have rows to write to.
-        mLocalRow = mstructResults.thisDataSet.Tables(0).NewRow
-        mstructResults.thisDataSet.Tables(0).Rows.Add(mLocalRow)
-        mInternalRow = mstructResults.thisDataSet.Tables(1).NewRow
-        mstructResults.thisDataSet.Tables(1).Rows.Add(mInternalRow)
+        mLocalRow = mstructResults.thisDataSet.Tables(Constants.TABLES.Local).NewRow
+        mstructResults.thisDataSet.Tables(Constants.TABLES.Local).Rows.Add(mLocalRow)
+        mInternalRow = mstructResults.thisDataSet.Tables(Constants.TABLES.Internal).NewRow
+        mstructResults.thisDataSet.Tables(Constants.TABLES.Internal).Rows.Add(mInternalRow)
 
         FillTextBox()
 
@@ -208,22 +206,22 @@ Public Class frmFilterString
         i = DataGrid1.CurrentRowIndex
 
         ' Both tables lose the same index so the pairs stay aligned.
-        mstructResults.thisDataSet.Tables(0).Rows.RemoveAt(i)
-        mstructResults.thisDataSet.Tables(1).Rows.RemoveAt(i)
+        mstructResults.thisDataSet.Tables(Constants.TABLES.Local).Rows.RemoveAt(i)
+        mstructResults.thisDataSet.Tables(Constants.TABLES.Internal).Rows.RemoveAt(i)
 
         ' If no row is left, a blank pair is added so the combo handlers always have rows to write
         ' to.
         If DataGrid1.CurrentRowIndex < 0 Then
 
-            mLocalRow = mstructResults.thisDataSet.Tables(0).NewRow
-            mstructResults.thisDataSet.Tables(0).Rows.Add(mLocalRow)
-            mInternalRow = mstructResults.thisDataSet.Tables(1).NewRow
-            mstructResults.thisDataSet.Tables(1).Rows.Add(mInternalRow)
+            mLocalRow = mstructResults.thisDataSet.Tables(Constants.TABLES.Local).NewRow
+            mstructResults.thisDataSet.Tables(Constants.TABLES.Local).Rows.Add(mLocalRow)
+            mInternalRow = mstructResults.thisDataSet.Tables(Constants.TABLES.Internal).NewRow
+            mstructResults.thisDataSet.Tables(Constants.TABLES.Internal).Rows.Add(mInternalRow)
 
-        ElseIf DataGrid1.CurrentRowIndex = mstructResults.thisDataSet.Tables(0).Rows.Count - 1 OrElse mLocalRow.RowState = DataRowState.Detached Then
+        ElseIf DataGrid1.CurrentRowIndex = mstructResults.thisDataSet.Tables(Constants.TABLES.Local).Rows.Count - 1 OrElse mLocalRow.RowState = DataRowState.Detached Then
 
-            mLocalRow = mstructResults.thisDataSet.Tables(0).Rows(DataGrid1.CurrentRowIndex)
-            mInternalRow = mstructResults.thisDataSet.Tables(1).Rows(DataGrid1.CurrentRowIndex)
+            mLocalRow = mstructResults.thisDataSet.Tables(Constants.TABLES.Local).Rows(DataGrid1.CurrentRowIndex)
+            mInternalRow = mstructResults.thisDataSet.Tables(Constants.TABLES.Internal).Rows(DataGrid1.CurrentRowIndex)
 
         End If
 
@@ -246,14 +244,14 @@ Public Class frmFilterString
 
         ' Loading may replace the tables, so the grid is rebound and the last row becomes the one
         ' being edited.
-        DataGrid1.DataSource = mstructResults.thisDataSet.Tables(0)
+        DataGrid1.DataSource = mstructResults.thisDataSet.Tables(Constants.TABLES.Local)
 
         Dim i As Integer
 
-        i = mstructResults.thisDataSet.Tables(0).Rows.Count - 1
+        i = mstructResults.thisDataSet.Tables(Constants.TABLES.Local).Rows.Count - 1
         If i >= 0 Then
-            mLocalRow = mstructResults.thisDataSet.Tables(0).Rows(i)
-            mInternalRow = mstructResults.thisDataSet.Tables(1).Rows(i)
+            mLocalRow = mstructResults.thisDataSet.Tables(Constants.TABLES.Local).Rows(i)
+            mInternalRow = mstructResults.thisDataSet.Tables(Constants.TABLES.Internal).Rows(i)
         End If
 
         FillTextBox()
@@ -335,8 +333,8 @@ Public Class frmFilterString
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim i As Integer
 
-        For i = 0 To mstructResults.thisDataSet.Tables(0).Rows.Count - 1
-            mstructResults.thisDataSet.Tables(1).Rows(i).Item("Criteria") = mstructResults.thisDataSet.Tables(0).Rows(i).Item("Criteria")
+        For i = 0 To mstructResults.thisDataSet.Tables(Constants.TABLES.Local).Rows.Count - 1
+            mstructResults.thisDataSet.Tables(Constants.TABLES.Internal).Rows(i).Item("Criteria") = mstructResults.thisDataSet.Tables(Constants.TABLES.Local).Rows(i).Item("Criteria")
         Next
 
         FillTextBox()
@@ -357,9 +355,9 @@ Public Class frmFilterString
             i = DataGrid1.CurrentRowIndex
 
             ' A click on a row header or a cell makes that row pair the one the combos edit.
-            If i < mstructResults.thisDataSet.Tables(0).Rows.Count Then
-                mLocalRow = mstructResults.thisDataSet.Tables(0).Rows(i)
-                mInternalRow = mstructResults.thisDataSet.Tables(1).Rows(i)
+            If i < mstructResults.thisDataSet.Tables(Constants.TABLES.Local).Rows.Count Then
+                mLocalRow = mstructResults.thisDataSet.Tables(Constants.TABLES.Local).Rows(i)
+                mInternalRow = mstructResults.thisDataSet.Tables(Constants.TABLES.Internal).Rows(i)
             End If
 
         End If
