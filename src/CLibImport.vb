@@ -127,9 +127,9 @@ Public Class CLibImport
                 ' not read.
             Loop Until mvarstrFileLine Is Nothing Or mvarstrFileLine = ""
 
-            ' Identifiers are assigned to every table from Foils through enum value 7, not only
+            ' Identifiers are assigned to every table from Foils through Coverlays, not only
             ' the table just filled. This runs only if every line was read.
-            For enmFile = Constants.Files.Foils To CType(7, Constants.Files)
+            For enmFile = Constants.Files.Foils To Constants.Files.Coverlays
                 MaterialsLibrary.AddIDValues(mvarlibLibrary.Tables(enmFile))
             Next
 

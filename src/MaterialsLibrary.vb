@@ -578,9 +578,9 @@ Public Class MaterialsLibrary
 			End If
 
 			' Constants.Files values are used directly as indexes into Tables. The range from
-			' Foils to 7 must therefore match the order of tables in Dataset1, and each table in
-			' it needs an "ID" column.
-			For FileIndex As Constants.Files = Constants.Files.Foils To CType(7, Constants.Files)
+			' Foils to Coverlays must therefore match the order of tables in Dataset1, and each
+			' table in it needs an "ID" column.
+			For FileIndex As Constants.Files = Constants.Files.Foils To Constants.Files.Coverlays
 				AddIDValues(Tables(FileIndex))
 			Next
 
@@ -597,7 +597,7 @@ Public Class MaterialsLibrary
 					' would otherwise add its rows to the unconverted ones.
 					Clear()
 					If Not LoadLibrary(strFileName, False) Then Return False
-					For FileIndex As Constants.Files = Constants.Files.Foils To CType(7, Constants.Files)
+					For FileIndex As Constants.Files = Constants.Files.Foils To Constants.Files.Coverlays
 						AddIDValues(Tables(FileIndex))
 					Next
 				Catch ex As Exception

@@ -244,14 +244,14 @@ Public Class frmMaterialsLibrary
     Private Sub SetUpLibraryColumnOrder()
         ' The tables are indexed by position, so this order must match the library's table layout.
         ' Each name here is also the key used in SetTableStyles.
-        SetColumnOrder("Foils", dgFoils, MaterialsLibrary.Tables(0).Columns, CSTFoil.sColumnOrderArray, False)
-        SetColumnOrder("Cores", dgCores, MaterialsLibrary.Tables(3).Columns, CSTCore.sColumnOrderArray, False)
-        SetColumnOrder("Idents", dgIdents, MaterialsLibrary.Tables(5).Columns, CSTIdent.sColumnOrderArray, False)
-        SetColumnOrder("PrePreg", dgPrePreg, MaterialsLibrary.Tables(2).Columns, CSTPrepreg.sColumnOrderArray, False)
-        SetColumnOrder("SolderMasks", dgSolderMasks, MaterialsLibrary.Tables(4).Columns, CSTSolderMask.sColumnOrderArray, False)
-        SetColumnOrder("Peelables", dgPeelables, MaterialsLibrary.Tables(6).Columns, CSTPeelable.sColumnOrderArray, False)
-        SetColumnOrder("RCC", dgRCC, MaterialsLibrary.Tables(1).Columns, CSTRCC.sColumnOrderArray, False)
-        SetColumnOrder("Coverlays", dgCoverlays, MaterialsLibrary.Tables(7).Columns, CSTCoverlay.sColumnOrderArray, False)
+        SetColumnOrder("Foils", dgFoils, MaterialsLibrary.Tables(Constants.Files.Foils).Columns, CSTFoil.sColumnOrderArray, False)
+        SetColumnOrder("Cores", dgCores, MaterialsLibrary.Tables(Constants.Files.Cores).Columns, CSTCore.sColumnOrderArray, False)
+        SetColumnOrder("Idents", dgIdents, MaterialsLibrary.Tables(Constants.Files.IdentInks).Columns, CSTIdent.sColumnOrderArray, False)
+        SetColumnOrder("PrePreg", dgPrePreg, MaterialsLibrary.Tables(Constants.Files.PrePregs).Columns, CSTPrepreg.sColumnOrderArray, False)
+        SetColumnOrder("SolderMasks", dgSolderMasks, MaterialsLibrary.Tables(Constants.Files.SolderMasks).Columns, CSTSolderMask.sColumnOrderArray, False)
+        SetColumnOrder("Peelables", dgPeelables, MaterialsLibrary.Tables(Constants.Files.PeelableMasks).Columns, CSTPeelable.sColumnOrderArray, False)
+        SetColumnOrder("RCC", dgRCC, MaterialsLibrary.Tables(Constants.Files.RCCs).Columns, CSTRCC.sColumnOrderArray, False)
+        SetColumnOrder("Coverlays", dgCoverlays, MaterialsLibrary.Tables(Constants.Files.Coverlays).Columns, CSTCoverlay.sColumnOrderArray, False)
         ' Rebuilding a style drops its alternating colour, so the colours are applied again after
         ' every column-order change.
         SetTableStyles()
