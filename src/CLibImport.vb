@@ -201,7 +201,7 @@ Public Class CLibImport
         Dim tmpString As String
         Dim tmpNumber As Double
 
-        For I = intStartCount To CInt(intStartCount + intNumberOfFields - 1)
+        For I = intStartCount To intStartCount + intNumberOfFields - 1
             intListCount = 0
             intFoundPos = mvarstrFileLine.IndexOf(mvarstrDelimiter)
             intLength = intFoundPos - intListCount
@@ -229,7 +229,7 @@ Public Class CLibImport
         Dim I, intFoundPos, intListCount, intLength As Int32
         Dim tmpString As String
 
-        For I = intStartCount To CInt(intStartCount + intNumberOfFields - 1)
+        For I = intStartCount To intStartCount + intNumberOfFields - 1
             intListCount = 0
             intFoundPos = mvarstrFileLine.IndexOf(mvarstrDelimiter)
             intLength = intFoundPos - intListCount
@@ -251,7 +251,7 @@ Public Class CLibImport
     Private Sub AddUserDefinedFields(ByRef intStartCount As Int32, ByVal intNumberOfFields As Int32)
         Dim I As Int32
 
-        For I = intStartCount To CInt(intStartCount + intNumberOfFields - 1)
+        For I = intStartCount To intStartCount + intNumberOfFields - 1
             mvarDataRow.Item(I) = ""
         Next
         intStartCount = intStartCount + intNumberOfFields

@@ -499,7 +499,7 @@ Public Class frmAddSwapBrowseGeneric
          End If
 
 
-         '' Begin fix issue #14817. Legacy outer cores that
+         '' Legacy outer cores that
          '' had been saved should have had their soldermask
          '' and sidemark layers removed from the cores that
          '' got put into the stack-up. Soldermask layers need
@@ -508,11 +508,10 @@ Public Class frmAddSwapBrowseGeneric
          For intCounter = 0 To TmpMaterial.NumberOfDielectrics - 1
             TmpMaterial.Dielectric(intCounter).ResetIsolationDepth()
          Next
-         ' End of fix issue #14817.
 
          If UCase(mstrFormMode) <> "BROWSE" Then
 
-            Dim bolIsSymmetric As Boolean = CBool(tlbbtnASG_Symmetrical.Pushed)
+            Dim bolIsSymmetric As Boolean = tlbbtnASG_Symmetrical.Pushed
 
             bolReturn = _CStackUp.AddMaterial(TmpMaterial, AddPosition, bolIsSymmetric)
 
@@ -746,7 +745,7 @@ Public Class frmAddSwapBrowseGeneric
 
          _CStackUp.StackUpCollection(_CStackUp.SelectedMaterialIndex) = NewMaterial
 
-         ' Begin fix issue #14817. Legacy outer cores that
+         ' Legacy outer cores that
          ' had been saved should have had their soldermask
          ' and sidemark layers removed from the cores that
          ' got put into the stack-up. Soldermask layers need
@@ -757,9 +756,8 @@ Public Class frmAddSwapBrowseGeneric
             NewMaterial.Dielectric(Counter).ResetIsolationDepth()
 
          Next
-         ' End of fix issue #14817.
 
-         blnIsSymmetric = CBool(tlbbtnASG_Symmetrical.Pushed)
+         blnIsSymmetric = tlbbtnASG_Symmetrical.Pushed
          If blnIsSymmetric Then
             ' The mirrored counterpart is replaced only after the selected slot holds the new
             ' material.

@@ -209,7 +209,7 @@ Partial Public Class frmDataSolderMasks
 
             objDataset1.Merge(tempDataSet)
             ' CurrentRecord must be set before DataSet, because the position is applied here.
-            Me.BindingContext(objDataset1, "SolderMasks").Position = CInt(mintCurrentRecord)
+            Me.BindingContext(objDataset1, "SolderMasks").Position = mintCurrentRecord
             ' This uses the same format as objDataset1_PositionChanged; position 0 of 3 shows
             ' "1 of  3".
             lblNavLocation.Text = ((Me.BindingContext(objDataset1, "SolderMasks").Position + 1).ToString & " of  " & (Me.BindingContext(objDataset1, "SolderMasks").Count.ToString))

@@ -342,7 +342,7 @@ Public Class frmMaterialsLibrary
             ' An invalid filter expression throws here, inside the Try. The grid has already been
             ' switched to dvSelection, so the Catch must put back the saved source. Clear Filter
             ' is only enabled once a filter has been applied successfully.
-            dvSelection.RowFilter = CStr(mstructFilter.strResults(1))
+            dvSelection.RowFilter = mstructFilter.strResults(Constants.TABLES.Internal)
             tlbbtnClearFilter.Enabled = True
         Catch myEx
             ' Chr(13) and Chr(10) put the exception text on its own line under the localised
