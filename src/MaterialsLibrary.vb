@@ -577,13 +577,6 @@ Public Class MaterialsLibrary
 				NoVersionDat = True
 			End If
 
-			' Constants.Files values are used directly as indexes into Tables. The range from
-			' Foils to Coverlays must therefore match the order of tables in Dataset1, and each
-			' table in it needs an "ID" column.
-			For FileIndex As Constants.Files = Constants.Files.Foils To Constants.Files.Coverlays
-				AddIDValues(Tables(FileIndex))
-			Next
-
 			If NoVersionDat Then
 				Try
 					Dim LibConverter As New Converter()
@@ -597,14 +590,18 @@ Public Class MaterialsLibrary
 					' would otherwise add its rows to the unconverted ones.
 					Clear()
 					If Not LoadLibrary(strFileName, False) Then Return False
-					For FileIndex As Constants.Files = Constants.Files.Foils To Constants.Files.Coverlays
-						AddIDValues(Tables(FileIndex))
-					Next
 				Catch ex As Exception
 					MsgBox(ex.Message, MsgBoxStyle.Critical, "JalsaTix")
 					Return False
 				End Try
 			End If
+
+			' Constants.Files values are used directly as indexes into Tables. The range from
+			' Foils to Coverlays must therefore match the order of tables in Dataset1, and each
+			' table in it needs an "ID" column.
+			For FileIndex As Constants.Files = Constants.Files.Foils To Constants.Files.Coverlays
+				AddIDValues(Tables(FileIndex))
+			Next
 		End If
 		Return True
 	End Function
