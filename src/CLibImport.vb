@@ -60,6 +60,7 @@ Public Class CLibImport
         Dim strElements()  As String
         Dim intLineCount   As Int32
         Dim enmFile        As Constants.Files
+        Dim intNextID      As Integer
 
         ' A missing file returns True, as a success, and no rows are added.
         If Not System.IO.File.Exists(mvarstrFileName) Then
@@ -74,6 +75,7 @@ Public Class CLibImport
         End Try
 
         intLineCount = 1
+        intNextID = MaterialsLibrary.NextIDValue(mvarlibLibrary.Tables(mvarFileType))
         Try
             mvarstrFileLine = objTextStream.ReadLine
             ' The first line must contain the delimiter and the class name, ignoring case. For
@@ -117,7 +119,8 @@ Public Class CLibImport
                     ' The row is added only after ArrayToRow returns, with the next ID, since the
                     ' ID may not be null. Rows from earlier lines stay in the table when a later
                     ' line fails.
-                    mvarDataRow("ID") = MaterialsLibrary.NextIDValue(mvarlibLibrary.Tables(mvarFileType))
+                    mvarDataRow("ID") = intNextID
+                    intNextID += 1
                     mvarlibLibrary.Tables(mvarFileType).Rows.Add(mvarDataRow)
 
                 End If
