@@ -351,14 +351,15 @@ Public Class MaterialsLibrary
 	'****************************************************************************************
 	Public Function QuerySaveChangedMaterialsLibrary() As Boolean
 		' Yes saves through the dialog, and No leaves the library unsaved. Both return True, even
-		' when the save dialog is then dismissed; only Cancel returns False.
+		' when the save dialog is then dismissed; Cancel, or a file that could not be written,
+		' returns False.
 		Select Case _
 			MsgBox(locrmManager.GetString("MaterialsLibraryMayHaveChanged"), MsgBoxStyle.Question Or _
 			 MsgBoxStyle.YesNoCancel)
 			Case MsgBoxResult.Cancel
 				Return False
 			Case MsgBoxResult.Yes
-				SaveLibrary_WithDialog()
+				Return SaveLibrary_WithDialog()
 		End Select
 		Return True
 	End Function
@@ -370,11 +371,12 @@ Public Class MaterialsLibrary
 	'
 	' Inputs:		None
 	'
-	' Returns:		None
+	' Returns:		Boolean: False when the chosen file could not be written; a dismissed
+	'				dialog writes nothing and returns True
 	'
 	' Date: 3/12/2002
 	'************************************************************************************
-	Public Sub SaveLibrary_WithDialog()
+	Public Function SaveLibrary_WithDialog() As Boolean
 		Dim srSaveFileDialog As New SaveFileDialog()
 		Dim drDialogStatus As DialogResult
 
@@ -390,10 +392,10 @@ Public Class MaterialsLibrary
 		If drDialogStatus = DialogResult.OK Then
 			' The stored filename changes only when the user confirms the dialog.
 			_strMaterialsLibraryFilename = srSaveFileDialog.FileName
-			SaveLibrary(_strMaterialsLibraryFilename)
+			Return SaveLibrary(_strMaterialsLibraryFilename)
 		End If
-
-	End Sub
+		Return True
+	End Function
 
 	'************************************************************************************
 	' Method name:	SaveLibrary()
@@ -402,11 +404,11 @@ Public Class MaterialsLibrary
 	'
 	' Inputs:		String: Filename
 	'
-	' Returns:		None
+	' Returns:		Boolean: False when the file could not be written
 	'
 	' Date: 08/11/2001
 	'************************************************************************************
-	Public Sub SaveLibrary(ByVal strFileName As String)
+	Public Function SaveLibrary(ByVal strFileName As String) As Boolean
 		Dim dtblData As System.Data.DataTable
 		Dim drwData As System.Data.DataRow
 		Dim coldata As System.Data.DataColumn
@@ -447,14 +449,16 @@ Public Class MaterialsLibrary
 
 		Try
 
-			' A write failure is reported to the user and not rethrown, so the caller cannot tell
-			' that the save failed.
+			' A write failure is reported to the user and returned as False, so the caller does
+			' not go on as if the library were saved.
 			WriteXml(strFileName)
 
 		Catch e As Exception
 			MsgBox(locrmManager.GetString("FailedWriteFile") & vbCrLf & e.Message)
+			Return False
 		End Try
-	End Sub 'SaveLibrary
+		Return True
+	End Function 'SaveLibrary
 
 	'************************************************************************************
 	' Method name: LoadLibrary_WithDialog

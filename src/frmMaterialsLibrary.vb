@@ -363,7 +363,8 @@ Public Class frmMaterialsLibrary
     ''' <summary>
     ''' Returns True when the caller may go ahead: either the user chose to save and the save dialog
     ''' was shown (unless saving is locked, as the Save button is), or the user chose to discard.
-    ''' Returns False on Cancel. In both True cases the changed flag is reset.
+    ''' Returns False on Cancel, or when the chosen file could not be written. In both True cases
+    ''' the changed flag is reset.
     ''' </summary>
     Private Function QuerySaveLibrary() As Boolean
         Dim result As DialogResult
@@ -372,7 +373,7 @@ Public Class frmMaterialsLibrary
         result = CType(MsgBox(rmMessageText.GetString("LibraryContentsChanged"), MsgBoxStyle.YesNoCancel), DialogResult)
         Select Case result
             Case DialogResult.Yes
-                If tlbbtnSaveLibrary.Enabled Then MaterialsLibrary.SaveLibrary_WithDialog()
+                If tlbbtnSaveLibrary.Enabled AndAlso Not MaterialsLibrary.SaveLibrary_WithDialog() Then Return (False)
                 mblnLibraryChanged = False
                 Return (True)
             Case DialogResult.No
@@ -397,6 +398,18 @@ Public Class frmMaterialsLibrary
         dgRCC.DataSource = MaterialsLibrary.RCC
         dgSolderMasks.DataSource = MaterialsLibrary.SolderMasks
     End Sub
+
+    ''' <summary>
+    ''' The filtered grid shows the library's own table, so a row changed or deleted in it marks the
+    ''' library changed. Loading a file changes rows of that table too; the Load button clears the
+    ''' flag again.
+    ''' </summary>
+    Private Sub dvSelection_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs) Handles dvSelection.ListChanged
+        Select Case e.ListChangedType
+            Case ListChangedType.ItemChanged, ListChangedType.ItemDeleted
+                mblnLibraryChanged = True
+        End Select
+    End Sub
     Private Sub tlbLibrary_ButtonClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles tlbLibrary.ButtonClick
 
         If e.Button Is tlbbtnExit Then
@@ -406,10 +419,12 @@ Public Class frmMaterialsLibrary
                 'Do you want to save, yes, no, cancel
                 If QuerySaveLibrary() Then
                     MaterialsLibrary.LoadLibrary_WithDialog()
+                    mblnLibraryChanged = False
                     SetUpForm()
                 End If
             Else
                 MaterialsLibrary.LoadLibrary_WithDialog()
+                mblnLibraryChanged = False
                 SetUpForm()
             End If
             ' This runs after both branches, even when the prompt was cancelled and nothing was
@@ -417,8 +432,7 @@ Public Class frmMaterialsLibrary
             LibraryFileName = MaterialsLibrary.MaterialsLibraryFilename
             Me.Text = LibraryFileName
         ElseIf e.Button Is tlbbtnSaveLibrary Then
-            MaterialsLibrary.SaveLibrary_WithDialog()
-            mblnLibraryChanged = False
+            If MaterialsLibrary.SaveLibrary_WithDialog() Then mblnLibraryChanged = False
             LibraryFileName = MaterialsLibrary.MaterialsLibraryFilename
             Me.Text = LibraryFileName
         ElseIf e.Button Is tlbbtnClearLibrary Then

@@ -191,6 +191,28 @@ Public Class GridViewTests
     End Sub
 
     ''' <summary>
+    ''' A value typed into the filtered grid edits the library's own row, so the library counts as
+    ''' changed: Clear then asks to save first.
+    ''' </summary>
+    <Fact>
+    Public Sub AnEditInTheFilteredGridMarksTheLibraryChanged()
+        OnUiThread(Sub()
+                       StartProgram()
+                       Dim objLibrary As New MaterialsLibrary
+                       objLibrary.LoadLibrary(WriteLibrary(TwoFoils), True)
+                       Dim frmMain As frmMaterialsLibrary = ShowMainWindow(objLibrary)
+                       AnswerFilter(frmMain, 4, ">", "20")
+                       Dim drvShown As DataRowView = CType(CType(FindControl(frmMain, "tbpFoils").Controls(0), DataGrid).DataSource, DataView)(0)
+                       drvShown.BeginEdit()
+                       drvShown("Description") = "Edited"
+                       drvShown.EndEdit()
+                       Assert.Equal(1, AnswerMessageBoxes("Cancel", Sub() ClickToolBarButton(frmMain, 2)).Count)
+                       Assert.Equal("Edited", objLibrary.Foils(1).Description)
+                       frmMain.Dispose()
+                   End Sub)
+    End Sub
+
+    ''' <summary>
     ''' Load columns takes an empty list as empty, and reports a file that names an unknown column
     ''' or holds no order line, leaving the order as it was.
     ''' </summary>

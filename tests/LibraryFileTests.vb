@@ -158,6 +158,28 @@ Public Class LibraryFileTests
     End Sub
 
     ''' <summary>
+    ''' A save to a file that cannot be written shows why, and the library stays changed: Clear
+    ''' then still asks to save first.
+    ''' </summary>
+    <Fact>
+    Public Sub AFailedSaveLeavesTheLibraryChanged()
+        OnUiThread(Sub()
+                       StartProgram()
+                       Dim objLibrary As New MaterialsLibrary
+                       objLibrary.LoadLibrary(WriteLibrary("<Foils><Description>F1</Description><CuThickness>35</CuThickness><Tolerance>10</Tolerance><ID>1</ID></Foils>"), True)
+                       Dim frmMain As frmMaterialsLibrary = ShowMainWindow(objLibrary)
+                       ClickGridRow(frmMain, "tbpFoils", 0, Sub(f)
+                                                                TypeInto(f, "editDescription", "F2")
+                                                                Click(f, "btnOK")
+                                                            End Sub)
+                       Dim strFile As String = Path.Combine(NewFileName(""), "library.mlbx")
+                       AnswerFileDialogs(New String() {strFile}, Sub() Assert.Equal(1, AnswerMessageBoxes("OK", Sub() ClickToolBarButton(frmMain, 4)).Count))
+                       Assert.Equal(1, AnswerMessageBoxes("Cancel", Sub() ClickToolBarButton(frmMain, 2)).Count)
+                       frmMain.Dispose()
+                   End Sub)
+    End Sub
+
+    ''' <summary>
     ''' A save-locked library is not written when the user answers Yes to saving the changes.
     ''' </summary>
     <Fact>
