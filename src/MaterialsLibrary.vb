@@ -344,7 +344,7 @@ Public Class MaterialsLibrary
 	'
 	' Inputs:	None:
 	'
-	' Return:	Boolean: False if the user selects Cancel
+	' Return:	Boolean: False if the user selects Cancel, or when the file could not be written
 	'
 	' Date:		19/6/2002
 	'
