@@ -35,13 +35,6 @@ Public Class DetailDialogTests
     End Sub
 
     ''' <summary>
-    ''' Whether the main window counts the library as changed: Clear then asks to save first.
-    ''' </summary>
-    Private Shared Function LibraryChanged(ByVal frmMain As frmMaterialsLibrary) As Boolean
-        Return AnswerMessageBoxes("Cancel", Sub() ClickToolBarButton(frmMain, 2)).Count = 1
-    End Function
-
-    ''' <summary>
     ''' In each dialog, 3 mils typed into a thickness box of the first record and OK leave the
     ''' library holding it in microns, the grid showing it in mils, and the library changed.
     ''' </summary>

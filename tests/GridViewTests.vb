@@ -206,7 +206,7 @@ Public Class GridViewTests
                        drvShown.BeginEdit()
                        drvShown("Description") = "Edited"
                        drvShown.EndEdit()
-                       Assert.Equal(1, AnswerMessageBoxes("Cancel", Sub() ClickToolBarButton(frmMain, 2)).Count)
+                       Assert.True(LibraryChanged(frmMain))
                        Assert.Equal("Edited", objLibrary.Foils(1).Description)
                        frmMain.Dispose()
                    End Sub)

@@ -174,7 +174,7 @@ Public Class LibraryFileTests
                                                             End Sub)
                        Dim strFile As String = Path.Combine(NewFileName(""), "library.mlbx")
                        AnswerFileDialogs(New String() {strFile}, Sub() Assert.Equal(1, AnswerMessageBoxes("OK", Sub() ClickToolBarButton(frmMain, 4)).Count))
-                       Assert.Equal(1, AnswerMessageBoxes("Cancel", Sub() ClickToolBarButton(frmMain, 2)).Count)
+                       Assert.True(LibraryChanged(frmMain))
                        frmMain.Dispose()
                    End Sub)
     End Sub

@@ -64,6 +64,13 @@ Public Module TestSupport
             .Invoke(tlbLibrary, New Object() {New ToolBarButtonClickEventArgs(tlbLibrary.Buttons(intButton))})
     End Sub
 
+    ''' <summary>
+    ''' Whether the main window counts the library as changed: Clear then asks to save first.
+    ''' </summary>
+    Public Function LibraryChanged(ByVal frmMain As frmMaterialsLibrary) As Boolean
+        Return AnswerMessageBoxes("Cancel", Sub() ClickToolBarButton(frmMain, 2)).Count = 1
+    End Function
+
     Public Function ShownTable(ByVal frmMain As Form, ByVal strTabPage As String) As DataTable
         Dim dgShown As DataGrid = CType(FindControl(frmMain, strTabPage).Controls(0), DataGrid)
         Return CType(dgShown.DataSource, DataTable)
